@@ -1,0 +1,537 @@
+Imports System.Web.UI
+Imports System.Web.UI.HtmlControls
+
+Namespace ASP
+Partial Public Class emr_dentalordering_aspx
+    Inherits Global.EMR_DentalOrdering
+
+    '''<summary>
+    '''UPRPocL8Exam control.
+    '''</summary>
+    Protected WithEvents UPRPocL8Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR8Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR8Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR7Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR7Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR6Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR6Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR5Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR5Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR4Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR4Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR3Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR3Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR2Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR2Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecR1Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecR1Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL1Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL1Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL2Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL2Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL3Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL3Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL4Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL4Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL5Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL5Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL6Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL6Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL7Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL7Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRRecL8Exam control.
+    '''</summary>
+    Protected WithEvents UPRRecL8Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR8Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR8Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR7Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR7Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR6Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR6Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR5Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR5Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR4Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR4Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR3Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR3Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR2Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR2Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobR1Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobR1Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL1Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL1Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL2Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL2Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL3Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL3Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL4Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL4Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL5Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL5Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL6Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL6Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL7Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL7Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    '''<summary>
+    '''UPRMobL8Exam control.
+    '''</summary>
+    Protected WithEvents UPRMobL8Exam As Global.System.Web.UI.HtmlControls.HtmlInputText
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRPocL8Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRPocL8Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRPocL8Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR8Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR8Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR8Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR7Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR7Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR7Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR6Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR6Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR6Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR5Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR5Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR5Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR4Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR4Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR4Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR3Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR3Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR3Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR2Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR2Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR2Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecR1Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecR1Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecR1Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL1Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL1Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL1Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL2Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL2Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL2Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL3Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL3Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL3Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL4Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL4Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL4Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL5Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL5Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL5Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL6Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL6Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL6Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL7Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL7Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL7Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRRecL8Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRRecL8Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRRecL8Exam"
+        inputControl.MaxLength = 3
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR8Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR8Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR8Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR7Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR7Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR7Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR6Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR6Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR6Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR5Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR5Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR5Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR4Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR4Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR4Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR3Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR3Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR3Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR2Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR2Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR2Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobR1Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobR1Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobR1Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL1Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL1Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL1Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL2Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL2Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL2Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL3Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL3Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL3Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL4Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL4Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL4Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL5Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL5Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL5Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL6Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL6Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL6Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL7Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL7Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL7Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+    <DebuggerNonUserCode()>
+    Private Function __BuildControlUPRMobL8Exam() As HtmlInputText
+        Dim inputControl As HtmlInputText = New HtmlInputText()
+        Me.UPRMobL8Exam = inputControl
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("type", "text")
+        inputControl.ID = "UPRMobL8Exam"
+        inputControl.MaxLength = 1
+        Call CType(inputControl, IAttributeAccessor).SetAttribute("style", "width: 20px;")
+        Return inputControl
+    End Function
+
+End Class
+End Namespace
