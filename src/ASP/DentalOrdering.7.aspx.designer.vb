@@ -21,7 +21,7 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "ExamChrtContent"
 
-        __ctrl.Attributes.SetAttribute("style", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "")
 
         __parser = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
@@ -106,11 +106,11 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "tab_2_contents"
 
-        __ctrl.Attributes.SetAttribute("class", "tab_contents")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "tab_contents")
 
-        __ctrl.Attributes.SetAttribute("data-menuid", "Exam")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("data-menuid", "Exam")
 
-        __ctrl.Attributes.SetAttribute("style", "overflow-y: scroll;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    overflow-x: hidden;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "overflow-y: scroll;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    overflow-x: hidden;")
 
         __parser = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
 
@@ -149,9 +149,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtExamination"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "3000")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "3000")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 100%; height: 60px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; height: 60px;")
 
         Return __ctrl
 
@@ -178,7 +178,7 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ClientIDMode = Global.System.Web.UI.ClientIDMode.Static
 
-        __ctrl.Attributes.SetAttribute("Style", "width: 100%;; " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;; " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         __ctrl.AutoPostBack = False
 
@@ -207,9 +207,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtPreviousExamination"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "3000")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "3000")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 99%; height: 60px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 99%; height: 60px;")
 
         Return __ctrl
 
@@ -232,9 +232,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkSymmmetries"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -257,9 +257,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkSwelling"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -282,9 +282,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkPain"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -305,13 +305,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.txtLymOth = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "txtLymOth"
 
         __ctrl.MaxLength = 60
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -338,9 +338,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtGST"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "400")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "400")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 50px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 50px;")
 
         Return __ctrl
 
@@ -367,9 +367,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtExmColor"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -396,9 +396,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtMargins"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -425,9 +425,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtPapillae"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -454,9 +454,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtConsistency"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -483,9 +483,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtArchitecture"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%; height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%; height: 30px;")
 
         Return __ctrl
 
@@ -512,9 +512,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtLips"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -541,9 +541,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtCheeks"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -570,9 +570,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtTongue"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -599,9 +599,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtPharynx"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -628,9 +628,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtFOM"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    height: 30px;")
 
         Return __ctrl
 
@@ -657,9 +657,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "txtIntraOralOth"
 
-        __ctrl.Attributes.SetAttribute("maxlength", "100")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("maxlength", "100")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 98%; height: 30px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 98%; height: 30px;")
 
         Return __ctrl
 
@@ -682,9 +682,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkBleeding"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -707,9 +707,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkSupression"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -732,9 +732,9 @@ Partial Public Class emr_dentalordering_aspx
 
         __ctrl.ID = "chkPocketing"
 
-        __ctrl.Attributes.SetAttribute("autofocus", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("autofocus", "")
 
-        __ctrl.Attributes.SetAttribute("type", "checkbox")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
 
         Return __ctrl
 
@@ -755,23 +755,23 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.imgUpperBuccalRgtExam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("ondrop", "drop(event)")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("ondrop", "drop(event)")
 
-        __ctrl.Attributes.SetAttribute("ondragover", "allowDrop(event)")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("ondragover", "allowDrop(event)")
 
-        __ctrl.Attributes.SetAttribute("class", "ImgEditor")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "ImgEditor")
 
-        __ctrl.Attributes.SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%; width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%; width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
 
         __ctrl.ID = "imgUpperBuccalRgtExam"
 
         __ctrl.Src = ""
 
-        __ctrl.Attributes.SetAttribute("data-url", "")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("data-url", "")
 
-        __ctrl.Attributes.SetAttribute("data-tool", "ExmTrtDentPen")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("data-tool", "ExmTrtDentPen")
 
-        __ctrl.Attributes.SetAttribute("usemap", "#UpperBuccalExam")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("usemap", "#UpperBuccalExam")
 
         Return __ctrl
 
@@ -792,13 +792,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR8Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR8Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -819,13 +819,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR7Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR7Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -846,13 +846,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR6Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR6Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -873,13 +873,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR5Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR5Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -900,13 +900,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR4Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR4Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -927,13 +927,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR3Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR3Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -954,13 +954,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR2Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR2Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -981,13 +981,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocR1Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocR1Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1008,13 +1008,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL1Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL1Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1035,13 +1035,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL2Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL2Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1062,13 +1062,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL3Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL3Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1089,13 +1089,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL4Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL4Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1116,13 +1116,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL5Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL5Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1143,13 +1143,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL6Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL6Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1170,13 +1170,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL7Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL7Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1197,13 +1197,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRPocL8Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRPocL8Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
@@ -1224,13 +1224,13 @@ Partial Public Class emr_dentalordering_aspx
 
         Me.UBRRecR8Exam = __ctrl
 
-        __ctrl.Attributes.SetAttribute("type", "text")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "text")
 
         __ctrl.ID = "UBRRecR8Exam"
 
         __ctrl.MaxLength = 3
 
-        __ctrl.Attributes.SetAttribute("style", "width: 20px;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 20px;")
 
         Return __ctrl
 
