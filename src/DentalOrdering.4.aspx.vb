@@ -235,7 +235,7 @@ Partial Class EMR_DentalOrdering
     ''' Fills the two dental chart type lists with the same codes and preselects adult (D001) or
     ''' child (D002). An explicit Selection request value wins; otherwise the patient's age decides.
     ''' </summary>
-    Private Sub GetDentalTypes()
+    Private Sub LoadDentalType()
         Dim oGenFn As New GenFunction
         Dim objDentalBll As New DentalOrderingBLL
         Dim objPatientbll As New PatientBLL

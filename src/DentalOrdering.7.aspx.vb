@@ -16,7 +16,7 @@ Partial Class EMR_DentalOrdering
     Inherits System.Web.UI.Page
 
 #Region "Diagnosis"
-    Protected Sub rptItemSelection_ItemCommand(ByVal source As Object, ByVal e As System.Web.UI.WebControls.RepeaterCommandEventArgs)
+    Protected Sub rptItemSelection_ItemCommand(ByVal source As Object, ByVal e As System.Web.UI.WebControls.RepeaterCommandEventArgs) Handles rptItemSelection.ItemCommand
         Dim GF As New GenFunction
         Try
             Dim dtDiagnosis As New DataTable
@@ -229,7 +229,7 @@ Partial Class EMR_DentalOrdering
         End Try
     End Sub
 
-    Protected Sub rptItemSelection_ItemDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.RepeaterItemEventArgs)
+    Protected Sub rptItemSelection_ItemDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.RepeaterItemEventArgs) Handles rptItemSelection.ItemDataBound
         If e.Item.ItemType = ListItemType.Item Or e.Item.ItemType = ListItemType.AlternatingItem Then
             CType(CType(e.Item.FindControl("cmbLevel"), HtmlSelect), HtmlSelect).Value = CType(CType(e.Item.FindControl("txtLevel"), HtmlInputHidden), HtmlInputHidden).Value
             CType(CType(e.Item.FindControl("cmbType"), HtmlSelect), HtmlSelect).Value = CType(CType(e.Item.FindControl("txtType"), HtmlInputHidden), HtmlInputHidden).Value
@@ -239,7 +239,7 @@ Partial Class EMR_DentalOrdering
         End If
     End Sub
 
-    Protected Sub btnDiagDentType_Click(sender As Object, e As System.EventArgs)
+    Protected Sub btnDiagDentType_Click(sender As Object, e As System.EventArgs) Handles btnDiagDentType.Click
         hdnChanged.Value = "0"
         rptItemSelection.DataSource = Nothing
         rptItemSelection.DataBind()

@@ -465,6 +465,39 @@ Partial Public Class EMR_DentalOrdering
         End Try
         Return True
     End Function
+
+    Private Function CheckIfFtpFileExists(ByVal VisitSlNo As String, ByVal PtNo As String, ByVal DoCode As String, ByVal FileName As String) As Boolean
+        Try
+            ' The same server, credentials and folder that FileUpload writes the visit's drawings to.
+            Dim objHospSetDTO As HospitalSettingsDto = New SettingsBLL().GetHospitalSettings()
+            Dim strftpPath As String = objHospSetDTO.FtpImagePath
+            Dim strftpUser As String = objHospSetDTO.FtpUserName
+            Dim strftppass As String = objHospSetDTO.FtpPassword
+            Dim dtftp As DataTable = New PatientFileBLL().GetScannedFilePath(PtNo)
+            If dtftp.Rows.Count > 0 AndAlso IIf(IsDBNull(dtftp.Rows(0)("SFC_FTPPATH")), "", dtftp.Rows(0)("SFC_FTPPATH")) <> "" Then
+                strftpPath = dtftp.Rows(0)("SFC_FTPPATH")
+                strftpUser = IIf(IsDBNull(dtftp.Rows(0)("SFC_FTPPATHUSNAME")), "", dtftp.Rows(0)("SFC_FTPPATHUSNAME"))
+                strftppass = IIf(IsDBNull(dtftp.Rows(0)("SFC_FTPPATHPWD")), "", dtftp.Rows(0)("SFC_FTPPATHPWD"))
+            End If
+            Dim keyFolder As String = ConfigurationManager.AppSettings("PatientFileFolder")
+            If IsNothing(keyFolder) Then
+                keyFolder = "PatientDocs/"
+            ElseIf Not String.IsNullOrEmpty(keyFolder) Then
+                keyFolder = keyFolder + "/"
+            End If
+            Dim OpnKey As Long = New OpConsultBLL().GetOpConsultation(VisitSlNo, PtNo, DoCode, "N").OpnKey
+            Dim request As System.Net.FtpWebRequest = DirectCast(System.Net.WebRequest.Create(strftpPath & "/" & keyFolder & PtNo & "/Dental/" & OpnKey & "/" & FileName), System.Net.FtpWebRequest)
+            request.Credentials = New System.Net.NetworkCredential(strftpUser, strftppass)
+            request.Method = System.Net.WebRequestMethods.Ftp.GetFileSize
+            request.KeepAlive = False
+            Using response As System.Net.FtpWebResponse = DirectCast(request.GetResponse(), System.Net.FtpWebResponse)
+            End Using
+
+        Catch ex As WebException
+            Return False
+        End Try
+        Return True
+    End Function
 #End Region
 
 End Class

@@ -165,6 +165,27 @@ Partial Class EMR_DentalOrdering
 #End Region
 
 #Region "Events"
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        ' Only the first request loads: hidden fields, list items, repeater rows, Visible and
+        ' view state come back with every postback.
+        If IsPostBack Then Return
+        hdnOpnKey.Value = New OpConsultBLL().GetOpConsultation(Request("VisitNo"), Request("pt_no"), Request("DoCode"), "N").OpnKey
+        ViewState("DiagnosisMust") = New SettingsBLL().GetDoctorSettings(Request("DoCode")).DoctorDiagMandatory
+        LoadRefHospital()
+        GetDentalExamEntry()
+        GetDentalExamEntryCanvasValues()
+        GetDentalExam()
+        CheckCoordsImageMap()
+        LoadDentalType()
+        LoadItems()
+        GetDentalOrder()
+        LoadDiagnosis()
+        CheckForPreviousExamEntries()
+        CheckForPreviousTreatmentEntries()
+        CheckForPreviousDentalOrders()
+        CheckForPreviousDentalDiagnosis()
+    End Sub
+
     Protected Sub chkSchemeOnly_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chkSchemeOnly.CheckedChanged
         LoadItems()
     End Sub
