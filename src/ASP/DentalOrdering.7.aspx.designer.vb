@@ -761,7 +761,7 @@ Partial Public Class emr_dentalordering_aspx
 
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("class", "ImgEditor")
 
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%; width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
 
         __ctrl.ID = "imgUpperBuccalRgtExam"
 

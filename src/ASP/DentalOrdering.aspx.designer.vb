@@ -77,6 +77,59 @@ Partial Public Class emr_dentalordering_aspx
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control18() As DataBoundLiteralControl
+        Dim literal As DataBoundLiteralControl = New DataBoundLiteralControl(3, 2)
+        literal.TemplateControl = Me
+        literal.SetStaticString(0, vbCrLf & "                                                    <img src='")
+        literal.SetStaticString(1, "'" & vbCrLf & "                                                        title=""")
+        literal.SetStaticString(2, """" & vbCrLf & "                                                        style=""float: left"" />" & vbCrLf & "                                                    ")
+        AddHandler literal.DataBinding, AddressOf Me.__DataBind__control18
+        Return literal
+    End Function
+
+    Public Sub __DataBind__control18(ByVal sender As Object, ByVal e As EventArgs)
+        Dim dataItemContainer As IDataItemContainer
+        Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
+        dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
+        target.SetDataBoundString(0, Convert.ToString(IIf(dataItemContainer.DataItem("Scheme") = "I" And dataItemContainer.DataItem("SchemeStatus") = "Y", "../Img/Umbrella.png", IIf(dataItemContainer.DataItem("Scheme") = "Y", "../Img/Scheme.png", "../Img/NoImage16.png")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(1, Convert.ToString(IIf(dataItemContainer.DataItem("Scheme") = "I" And dataItemContainer.DataItem("SchemeStatus") = "Y", "Under Insurance", IIf(dataItemContainer.DataItem("Scheme") = "Y", "Under Scheme", "")), System.Globalization.CultureInfo.CurrentCulture))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control19() As HtmlInputHidden
+        Dim hidden As HtmlInputHidden = New HtmlInputHidden()
+        hidden.TemplateControl = Me
+        CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
+        hidden.ID = "txtScheme"
+        AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control19
+        Return hidden
+    End Function
+
+    Public Sub __DataBinding__control19(ByVal sender As Object, ByVal e As EventArgs)
+        Dim dataItemContainer As IDataItemContainer
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
+        target.Value = Convert.ToString(dataItemContainer.DataItem("Scheme"), System.Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control20() As HtmlInputHidden
+        Dim hidden As HtmlInputHidden = New HtmlInputHidden()
+        hidden.TemplateControl = Me
+        CType(hidden, IAttributeAccessor).SetAttribute("type", "hidden")
+        hidden.ID = "hidSchemeStatus"
+        AddHandler hidden.DataBinding, AddressOf Me.__DataBinding__control20
+        Return hidden
+    End Function
+
+    Public Sub __DataBinding__control20(ByVal sender As Object, ByVal e As EventArgs)
+        Dim dataItemContainer As IDataItemContainer
+        Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
+        dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
+        target.Value = Convert.ToString(dataItemContainer.DataItem("SchemeStatus"), System.Globalization.CultureInfo.CurrentCulture)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control17(ByVal __ctrl As Control)
         Dim literal As DataBoundLiteralControl = Me.__BuildControl__control18()
         Dim hidden19 As HtmlInputHidden
@@ -105,6 +158,15 @@ Partial Public Class emr_dentalordering_aspx
         reportTypeHidden = Me.__BuildControl__control24()
         parser.AddParsedSubObject(reportTypeHidden)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                    " & vbCrLf & "                                                "))
+    End Sub
+
+    ''' <summary>
+    ''' Header of the scheme-icon column: blank, like its HeaderText.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control16(ByVal __ctrl As Control)
+        Dim parser As IParserAccessor = CType(__ctrl, IParserAccessor)
+        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                "))
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
@@ -343,6 +405,26 @@ Partial Public Class emr_dentalordering_aspx
         __ctrl.Add(outletField)
         Dim rateField As BoundField = Me.__BuildControl__control40()
         __ctrl.Add(rateField)
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control10(ByVal __ctrl As TableItemStyle)
+        __ctrl.CssClass = "TableHead"
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control11(ByVal __ctrl As TableItemStyle)
+        __ctrl.CssClass = "TableData FS11"
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control12(ByVal __ctrl As TableItemStyle)
+        __ctrl.CssClass = "pgr"
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control13(ByVal __ctrl As PagerSettings)
+        __ctrl.Position = PagerPosition.TopAndBottom
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

@@ -423,13 +423,57 @@ Namespace ASP
             __ctrl1.CssClass = "NewButton"
 
             ' The remove button is built on every row with this same ID. It is never disabled
-            ' here, so its handler gets no lock check from this binding.
+            ' here; its binding only hides it on locked unbilled rows, and its handler makes no
+            ' lock check of its own.
             __ctrl1.ID = "btnRemoveItem"
 
             AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control73
 
             Return __ctrl1
         End Function
+
+        Public Sub __DataBinding__control73(ByVal sender As Object, ByVal e As System.EventArgs)
+            Dim __ctrl1 As System.Web.UI.WebControls.ImageButton
+            __ctrl1 = CType(sender, System.Web.UI.WebControls.ImageButton)
+            Dim Container As System.Web.UI.WebControls.RepeaterItem
+            Container = CType(__ctrl1.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
+
+            __ctrl1.ImageUrl = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "../Img/Billed.png", "../Img/boxclose.png"), System.Globalization.CultureInfo.CurrentCulture)
+            ' rptDentOrder_ItemCommand splits this on commas: PO_SLNO, PR_SLNO, ProcPdCode, the date in
+            ' the same dd/MM/yyyy invariant form as hidRptDate, INC_SLNO, ToothSlno.
+            __ctrl1.CommandArgument = Container.DataItem("PO_SLNO") & "," & Container.DataItem("PR_SLNO") & "," & Container.DataItem("ProcPdCode") & "," & CDate(Container.DataItem("DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "," & Container.DataItem("INC_SLNO") & "," & Container.DataItem("ToothSlno")
+            __ctrl1.CommandName = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "Billed", "DeleteRow"), System.Globalization.CultureInfo.CurrentCulture)
+            __ctrl1.ToolTip = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "Billed", "Cancel"), System.Globalization.CultureInfo.CurrentCulture)
+            CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("style", Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "border: none;", "border: none;cursor:pointer;"), System.Globalization.CultureInfo.CurrentCulture))
+            ' Hidden on an unbilled row whose approval is approved, sent or rejected.
+            __ctrl1.Visible = CBool(IIf(((Container.DataItem("ApprovalStatus") = "Y") Or (Container.DataItem("ApprovalStatus") = "S") Or (Container.DataItem("ApprovalStatus") = "R")) And (Container.DataItem("Billed") = "N"), "false", "true"))
+        End Sub
+
+        <System.Diagnostics.DebuggerNonUserCode()>
+        Private Function __BuildControl__control74() As System.Web.UI.HtmlControls.HtmlInputHidden
+            Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden
+
+            __ctrl1 = New System.Web.UI.HtmlControls.HtmlInputHidden
+
+            __ctrl1.TemplateControl = Me
+
+            CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+
+            __ctrl1.ID = "hidRptBilled"
+
+            AddHandler __ctrl1.DataBinding, AddressOf Me.__DataBinding__control74
+
+            Return __ctrl1
+        End Function
+
+        Public Sub __DataBinding__control74(ByVal sender As Object, ByVal e As System.EventArgs)
+            Dim __ctrl1 As System.Web.UI.HtmlControls.HtmlInputHidden
+            __ctrl1 = CType(sender, System.Web.UI.HtmlControls.HtmlInputHidden)
+            Dim Container As System.Web.UI.WebControls.RepeaterItem
+            Container = CType(__ctrl1.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
+
+            __ctrl1.Value = Convert.ToString(Container.DataItem("Billed"), System.Globalization.CultureInfo.CurrentCulture)
+        End Sub
 
     End Class
 End Namespace

@@ -175,7 +175,7 @@ Partial Public Class emr_dentalordering_aspx
         Dim ctrl As New HtmlImage()
         imgUpperLingualRgtExam = ctrl
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "ImgEditor")
-        DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%; width: 100%;" & vbCrLf & "                                        z-index: 24;")
+        DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%;" & vbCrLf & "                                        z-index: 24;")
         ctrl.ID = "imgUpperLingualRgtExam"
         ctrl.Src = ""
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("data-url", "")

@@ -597,7 +597,7 @@ Partial Public Class emr_dentalordering_aspx
         Dim ctrl As New System.Web.UI.HtmlControls.HtmlImage
         Me.imgUpperpalatalRgtExam = ctrl
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("class", "ImgEditor")
-        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%; width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
+        CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;")
         ctrl.ID = "imgUpperpalatalRgtExam"
         ctrl.Src = ""
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("data-url", "")

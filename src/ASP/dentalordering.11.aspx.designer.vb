@@ -8,69 +8,6 @@ Imports System.Web.UI.WebControls
 Namespace ASP
 Partial Public Class emr_dentalordering_aspx
     Inherits Global.EMR_DentalOrdering
-    
-    '''<summary>
-    '''rptItemSelection control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents rptItemSelection As Global.System.Web.UI.WebControls.Repeater
-    
-    '''<summary>
-    '''hidDiagToothNo control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagToothNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    
-    '''<summary>
-    '''hidDiagSurface control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagSurface As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    
-    '''<summary>
-    '''hidDiagCoords control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagCoords As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    
-    '''<summary>
-    '''hidDiagPdCode control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagPdCode As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    
-    '''<summary>
-    '''hidDiagToothSlNo control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagToothSlNo As Global.System.Web.UI.HtmlControls.HtmlInputHidden
-    
-    '''<summary>
-    '''hidDiagCount control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents hidDiagCount As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control111() As HtmlInputHidden

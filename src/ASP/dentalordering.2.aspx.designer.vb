@@ -534,5 +534,353 @@ Partial Public Class emr_dentalordering_aspx
         Return result
     End Function
 
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control41(ByVal container As System.Web.UI.Control)
+        Dim parser As System.Web.UI.IParserAccessor = container
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhdnChanged())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhdnInSchemeCheck())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlrptDentOrder())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidDentCode())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidTooth())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidToothNo())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidToothSlNo())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidSurface())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidPdCode())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlbtSave())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlbtDeleteTempImg())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlhidCoords())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                "))
+        parser.AddParsedSubObject(__BuildControlbtDelSave())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                            "))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlrptDentOrder() As System.Web.UI.WebControls.Repeater
+        Dim result As System.Web.UI.WebControls.Repeater
+        Dim ctl As System.Web.UI.WebControls.Repeater = New System.Web.UI.WebControls.Repeater()
+        rptDentOrder = ctl
+        ctl.TemplateControl = Me
+        ctl.HeaderTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control42))
+        ctl.ItemTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control43))
+        ctl.FooterTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control75))
+        ctl.ID = "rptDentOrder"
+        result = ctl
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' One order line. The bound literals among 44-73 open the row and its cells; the literals
+    ''' here only separate the controls and close the cells they leave open.
+    ''' </summary>
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control43(ByVal container As System.Web.UI.Control)
+        Dim space As String = vbCrLf & "                                                "
+        Dim parser As System.Web.UI.IParserAccessor = container
+        parser.AddParsedSubObject(__BuildControl__control44())
+        parser.AddParsedSubObject(__BuildControl__control45())
+        parser.AddParsedSubObject(__BuildControl__control46())
+        parser.AddParsedSubObject(__BuildControl__control47())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control48())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control49())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control50())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control51())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control52())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control53())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control54())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control55())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control56())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control57())
+        parser.AddParsedSubObject(__BuildControl__control58())
+        parser.AddParsedSubObject(__BuildControl__control59())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control60())
+        parser.AddParsedSubObject(__BuildControl__control61())
+        parser.AddParsedSubObject(__BuildControl__control62())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control63())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control64())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "))
+        parser.AddParsedSubObject(__BuildControl__control65())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "))
+        parser.AddParsedSubObject(__BuildControl__control66())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "))
+        parser.AddParsedSubObject(__BuildControl__control67())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control68())
+        parser.AddParsedSubObject(__BuildControl__control69())
+        parser.AddParsedSubObject(__BuildControl__control70())
+        parser.AddParsedSubObject(__BuildControl__control71())
+        parser.AddParsedSubObject(__BuildControl__control72())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                            <td align=""left"" nowrap>" & vbCrLf & "                                                "))
+        parser.AddParsedSubObject(__BuildControl__control73())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(space))
+        parser.AddParsedSubObject(__BuildControl__control74())
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    "))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control75(ByVal container As System.Web.UI.Control)
+        Dim parser As System.Web.UI.IParserAccessor = container
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                        </tbody> </table>" & vbCrLf & "                                    "))
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidDentCode() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidDentCode = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidDentCode"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidTooth() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidTooth = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidTooth"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidToothNo() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidToothNo = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidToothNo"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidToothSlNo() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidToothSlNo = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidToothSlNo"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidSurface() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidSurface = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidSurface"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidPdCode() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidPdCode = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidPdCode"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlbtSave() As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
+        btSave = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
+        ctl.ID = "btSave"
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlbtDeleteTempImg() As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
+        btDeleteTempImg = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
+        ctl.ID = "btDeleteTempImg"
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlhidCoords() As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim result As System.Web.UI.HtmlControls.HtmlInputHidden
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputHidden = New System.Web.UI.HtmlControls.HtmlInputHidden()
+        hidCoords = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
+        ctl.ID = "hidCoords"
+        ctl.Value = ""
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlbtDelSave() As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim result As System.Web.UI.HtmlControls.HtmlInputButton
+        Dim ctl As System.Web.UI.HtmlControls.HtmlInputButton = New System.Web.UI.HtmlControls.HtmlInputButton()
+        btDelSave = ctl
+        ctl.TemplateControl = Me
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "button")
+        ctl.ID = "btDelSave"
+        CType(ctl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "display: none;")
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control77() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btDeleteTempImg"
+        ctl.EventName = "ServerClick"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control78() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btnDummySave"
+        ctl.EventName = "Click"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control79() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btSave"
+        ctl.EventName = "ServerClick"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control80() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btFav"
+        ctl.EventName = "ServerClick"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control81() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "chkSchemeOnly"
+        ctl.EventName = "CheckedChanged"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control82() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btnOrder"
+        ctl.EventName = "ServerClick"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control83() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "grdItemSelection"
+        ctl.EventName = "RowCommand"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControl__control84() As System.Web.UI.AsyncPostBackTrigger
+        Dim result As System.Web.UI.AsyncPostBackTrigger
+        Dim ctl As System.Web.UI.AsyncPostBackTrigger = New System.Web.UI.AsyncPostBackTrigger()
+        ctl.ControlID = "btDelSave"
+        ctl.EventName = "ServerClick"
+        result = ctl
+        Return result
+    End Function
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Sub __BuildControl__control76(ByVal triggers As System.Web.UI.UpdatePanelTriggerCollection)
+        triggers.Add(__BuildControl__control77())
+        triggers.Add(__BuildControl__control78())
+        triggers.Add(__BuildControl__control79())
+        triggers.Add(__BuildControl__control80())
+        triggers.Add(__BuildControl__control81())
+        triggers.Add(__BuildControl__control82())
+        triggers.Add(__BuildControl__control83())
+        triggers.Add(__BuildControl__control84())
+    End Sub
+
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Private Function __BuildControlupdPanel1() As System.Web.UI.UpdatePanel
+        Dim result As System.Web.UI.UpdatePanel
+        Dim ctl As System.Web.UI.UpdatePanel = New System.Web.UI.UpdatePanel()
+        updPanel1 = ctl
+        ctl.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control41))
+        ctl.ID = "updPanel1"
+        ctl.UpdateMode = System.Web.UI.UpdatePanelUpdateMode.Conditional
+        __BuildControl__control76(ctl.Triggers)
+        result = ctl
+        Return result
+    End Function
+
 End Class
 End Namespace

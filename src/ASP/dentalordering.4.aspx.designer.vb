@@ -402,7 +402,7 @@ Partial Public Class emr_dentalordering_aspx
         ctrl = New System.Web.UI.HtmlControls.HtmlImage
         Me.imgUpperpalatalRgt = ctrl
         ctrl.Attributes("class") = "ImgEditor"
-        ctrl.Attributes("style") = "width: 100%; margin-top: 50px; height: 100%; width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;"
+        ctrl.Attributes("style") = "width: 100%; margin-top: 50px; height: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        z-index: 24;"
         ctrl.ID = "imgUpperpalatalRgt"
         ctrl.Src = ""
         ctrl.Attributes("data-url") = ""

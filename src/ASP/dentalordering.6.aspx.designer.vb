@@ -176,7 +176,7 @@ Partial Public Class emr_dentalordering_aspx
         Dim ctrl As HtmlImage = New HtmlImage()
         imgUpperLingualRgt = ctrl
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("class", "ImgEditor")
-        DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%; width: 100%;" & vbCrLf & "                                        z-index: 24;")
+        DirectCast(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 50px; height: 100%;" & vbCrLf & "                                        z-index: 24;")
         ctrl.ID = "imgUpperLingualRgt"
         ctrl.Src = ""
         DirectCast(ctrl, IAttributeAccessor).SetAttribute("data-url", "")

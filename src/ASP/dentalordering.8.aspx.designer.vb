@@ -320,7 +320,7 @@ Partial Public Class emr_dentalordering_aspx
         Dim ctrl As HtmlImage = New HtmlImage()
         imgLowerBuccalRgtExam = ctrl
         CType(ctrl, IAttributeAccessor).SetAttribute("class", "ImgEditor")
-        CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%; width: 100%;" & vbCrLf & "                                        z-index: 24;")
+        CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-top: 118px; height: 100%;" & vbCrLf & "                                        z-index: 24;")
         ctrl.ID = "imgLowerBuccalRgtExam"
         ctrl.Src = ""
         CType(ctrl, IAttributeAccessor).SetAttribute("data-url", "")

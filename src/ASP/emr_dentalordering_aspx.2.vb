@@ -8,16 +8,32 @@ Namespace ASP
         Inherits Global.EMR_DentalOrdering
 
         ''' <summary>
-        ''' Shared across every request for this page type. It must be filled before the first
-        ''' instance runs FrameworkInitialize, which points each instance at it.
+        ''' Shared across every request for this page type. FrameworkInitialize points each
+        ''' instance at it. Nothing fills it (the constructor reads no resource), so it stays
+        ''' Nothing and, under Mono, the resource-based literals add no markup.
         ''' </summary>
         Private Shared __stringResource As Object
 
         ''' <summary>
         ''' Shared by all instances. It is handed to AddWrappedFileDependencies so the page is
-        ''' rebuilt when a listed file changes.
+        ''' rebuilt when a listed file changes. The constructor lists no files, so it stays Nothing.
         ''' </summary>
         Private Shared __fileDependencies As Object
+
+        <DebuggerNonUserCode()>
+        Public Sub New()
+            Me.AppRelativeVirtualPath = "~/EMR/DentalOrdering.aspx"
+        End Sub
+
+        ''' <summary>
+        ''' Every @Page directive says AutoEventWireup="false": handlers are wired by Handles only,
+        ''' never also by their Page_* names.
+        ''' </summary>
+        Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlButton4() As HtmlInputButton
@@ -349,6 +365,118 @@ Namespace ASP
             Dim parser As IParserAccessor = alertParagraph
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
             Return alertParagraph
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControl__control2() As HtmlHead
+            Dim pageHead As HtmlHead = New HtmlHead("head")
+            Dim parser As IParserAccessor = pageHead
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    <link href=""../../css/styles.css?version=2"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../css/dentalordering.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""css/Emr.css?v=5.9"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../Content/styles.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../App_Themes/Omega/css/calendar.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & vbCrLf & "    " & vbCrLf & "    <link href=""library/owlcarousel/owl.carousel.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""https://cdnjs.cloudflare.com/ajax/libs/jqueryui/1.12.1/themes/base/jquery-ui.min.css""" & vbCrLf & "        rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""library/JCrop/css/jquery.Jcrop.min.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""css/DentalLabelImage.css?v=1.188"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <script type=""text/javascript"" src=""js/toothdetail.js?version=1""></script>" & vbCrLf))
+            Return pageHead
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlScriptManager1() As ScriptManager
+            Dim scriptManagerCtrl As ScriptManager = New ScriptManager()
+            Me.ScriptManager1 = scriptManagerCtrl
+            scriptManagerCtrl.ID = "ScriptManager1"
+            scriptManagerCtrl.EnablePageMethods = True
+            scriptManagerCtrl.ScriptMode = ScriptMode.Release
+            scriptManagerCtrl.EnablePartialRendering = True
+            Return scriptManagerCtrl
+        End Function
+
+        ''' <summary>
+        ''' ProgressTemplate of updateProgress1: a static overlay with the loading image.
+        ''' </summary>
+        <DebuggerNonUserCode()>
+        Private Sub __BuildControl__control8(ByVal __ctrl As Control)
+            Dim parser As IParserAccessor = __ctrl
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            <div style=""position: fixed; z-index: 999; height: 100%; width: 100%; background: rgba( 255, 255, 255, 0.5 );" & vbCrLf & "                margin: 0 auto; text-align: center;"">" & vbCrLf & "                <span style=""height: 200%; vertical-align: middle; text-align: center; color: #6f6666;"">" & vbCrLf & "                    <br />" & vbCrLf & "                    <img src=""../../App_Themes/Omega/images/Loading.gif"" style=""vertical-align: middle;" & vbCrLf & "                        text-align: center;"" />" & vbCrLf & "                </span>" & vbCrLf & "            </div>" & vbCrLf & "        "))
+        End Sub
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlupdateProgress1() As UpdateProgress
+            Dim progressCtrl As UpdateProgress = New UpdateProgress()
+            Me.updateProgress1 = progressCtrl
+            progressCtrl.ProgressTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control8))
+            progressCtrl.ID = "updateProgress1"
+            Return progressCtrl
+        End Function
+
+        ''' <summary>
+        ''' Tab header. Each header's data-content names the tab body whose data-menuid is the
+        ''' header's ID (ExmEntry tab_3, Exam tab_2, Order tab_1, Perio tab_4, Diagnosis tab_5).
+        ''' </summary>
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlExmEntry() As HtmlGenericControl
+            Dim exmEntryDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.ExmEntry = exmEntryDiv
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("class", "exam opened linked")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-content", "tab_3_contents")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            exmEntryDiv.ID = "ExmEntry"
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("style", "display: none")
+            Dim parser As IParserAccessor = exmEntryDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Exam" & vbCrLf & "                    "))
+            Return exmEntryDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlExam() As HtmlGenericControl
+            Dim examDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Exam = examDiv
+            CType(examDiv, IAttributeAccessor).SetAttribute("class", "exam linked")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-content", "tab_2_contents")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            examDiv.ID = "Exam"
+            Dim parser As IParserAccessor = examDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Dental Exam" & vbCrLf & "                    "))
+            Return examDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlOrder() As HtmlGenericControl
+            Dim orderDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Order = orderDiv
+            CType(orderDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-content", "tab_1_contents")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            orderDiv.ID = "Order"
+            Dim parser As IParserAccessor = orderDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Dental Order" & vbCrLf & "                    "))
+            Return orderDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlPerio() As HtmlGenericControl
+            Dim perioDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Perio = perioDiv
+            CType(perioDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-content", "tab_4_contents")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            perioDiv.ID = "Perio"
+            Dim parser As IParserAccessor = perioDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Perio Chart" & vbCrLf & "                    "))
+            Return perioDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlDiagnosis() As HtmlGenericControl
+            Dim diagnosisDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Diagnosis = diagnosisDiv
+            diagnosisDiv.ID = "Diagnosis"
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-content", "tab_5_contents")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            Dim parser As IParserAccessor = diagnosisDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Diagnosis" & vbCrLf & "                    "))
+            Return diagnosisDiv
         End Function
 
         <DebuggerNonUserCode()>

@@ -346,6 +346,140 @@ Namespace ASP
             Return ctrl
         End Function
 
+        <DebuggerNonUserCode()>
+        Private Function __BuildControldivRadType() As HtmlGenericControl
+            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
+            divRadType = ctrl
+            ctrl.TemplateControl = Me
+            ctrl.ID = "divRadType"
+            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 0px; margin-left: 5px; width: 46%;" & vbCrLf & "                                float: left; height: 1px;")
+            Dim parser As IParserAccessor = ctrl
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControllblopnDentType() As HtmlGenericControl
+            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
+            lblopnDentType = ctrl
+            ctrl.TemplateControl = Me
+            ctrl.ID = "lblopnDentType"
+            CType(ctrl, IAttributeAccessor).SetAttribute("for", "opnDentType")
+            Dim parser As IParserAccessor = ctrl
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    Patient Type"))
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlopnDentType() As DropDownList
+            Dim ctrl As DropDownList = New DropDownList()
+            opnDentType = ctrl
+            ctrl.TemplateControl = Me
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "opnDentType"
+            ctrl.ClientIDMode = ClientIDMode.Static
+            CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 100px;" & vbCrLf & "                                    height: 29px;")
+            ctrl.AutoPostBack = True
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlchkSchemeOnly() As CheckBox
+            Dim ctrl As CheckBox = New CheckBox()
+            chkSchemeOnly = ctrl
+            ctrl.TemplateControl = Me
+            ctrl.ApplyStyleSheetSkin(Me)
+            ctrl.ID = "chkSchemeOnly"
+            ctrl.AutoPostBack = True
+            CType(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlbtFav() As HtmlInputButton
+            Dim ctrl As HtmlInputButton = New HtmlInputButton()
+            btFav = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
+            ctrl.ID = "btFav"
+            ctrl.Value = "Show Fav List"
+            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
+            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
+            Return ctrl
+        End Function
+
+        ''' <summary>
+        ''' Starts as "N" (all items, not favourites); LoadItems and btFav read it.
+        ''' </summary>
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhidFav() As HtmlInputHidden
+            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
+            hidFav = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctrl.ID = "hidFav"
+            ctrl.Value = "N"
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhidActiveMenu() As HtmlInputHidden
+            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
+            hidActiveMenu = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctrl.ID = "hidActiveMenu"
+            ctrl.Value = "ExmEntry"
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhidopnDentType() As HtmlInputHidden
+            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
+            hidopnDentType = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctrl.ID = "hidopnDentType"
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlbtnMark() As HtmlInputButton
+            Dim ctrl As HtmlInputButton = New HtmlInputButton()
+            btnMark = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
+            ctrl.ID = "btnMark"
+            ctrl.Value = "Draw"
+            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
+            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlbtnChkCreditLimit() As HtmlInputButton
+            Dim ctrl As HtmlInputButton = New HtmlInputButton()
+            btnChkCreditLimit = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
+            ctrl.ID = "btnChkCreditLimit"
+            ctrl.Value = ""
+            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
+            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;" & vbCrLf & "                                    display: none;")
+            Return ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhidGISlno() As HtmlInputHidden
+            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
+            hidGISlno = ctrl
+            ctrl.TemplateControl = Me
+            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+            ctrl.ID = "hidGISlno"
+            ctrl.Value = ""
+            Return ctrl
+        End Function
+
         ''' <summary>
         ''' This template holds static markup only, with no server controls.
         ''' </summary>
