@@ -23,8 +23,8 @@ sed -e "s#@RUN_DIR@#$RUN_DIR#g" -e "s#@WWW@#$www#g" -e "s#@FTP_ROOT@#$ftp#g" \
 pids=()
 trap 'kill "${pids[@]}" 2>/dev/null; wait 2>/dev/null' EXIT
 trap 'exit 0' INT TERM
-python3 -m pyftpdlib -i 127.0.0.1 -p "$FTP_PORT" -d "$ftp" -u dental -P dental -w > "$RUN_DIR/ftp.log" 2>&1 & pids+=($!)
+/usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p "$FTP_PORT" -d "$ftp" -u dental -P dental -w > "$RUN_DIR/ftp.log" 2>&1 & pids+=($!)
 fastcgi-mono-server4 /applications=/:"$www" /socket=tcp:127.0.0.1:"$FCGI_PORT" > "$RUN_DIR/mono.log" 2>&1 & pids+=($!)
 nginx -p "$RUN_DIR" -c "$RUN_DIR/nginx.conf" & pids+=($!)
-echo "Serving: http://127.0.0.1:$HTTP_PORT/EMR/DentalOrdering.aspx?pt_no=P0001&VisitNo=V0002&DoCode=D01&VisitDate=@VISIT_DATE@"
+echo "Serving: http://127.0.0.1:$HTTP_PORT/EMR/DentalOrdering.aspx?pt_no=P0001&VisitNo=V0002&DoCode=D01&VisitDate=03/02/2025"
 wait -n
