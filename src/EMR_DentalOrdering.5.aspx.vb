@@ -183,7 +183,7 @@ SetProcedureDetails:
                     dr("CPT") = gvr.Cells(5).Text
                     dr("Rate") = gvr.Cells(7).Text
                     dr("Billed") = "N"
-                    dr("Amt") = Val(gvr.Cells(7).Text)
+                    dr("Amt") = Val(gvr.Cells(7).Text) * Val(dr("Qty"))
                     If dr("Scheme") = "I" Then
                         Dim b = New Cylaza.Mediware.CAS.Domain.BillingBLL()
                         Dim dtoVisit As New Cylaza.Mediware.CAS.Core.VisitDto()
@@ -191,7 +191,7 @@ SetProcedureDetails:
                         Dim dtCoper As New DataTable
                         dtoVisit = bvisit.GetVisit(Request.Item("VisitNo"), Request.Item("Pt_no"), Request.Item("DoCode"), "")
                         If dtoVisit.InsuranceNo.Length > 0 Then
-                            dtCoper = b.GetCoperBasedOnCategory(dtoVisit.InsuranceNo, dr("PdCode"))
+                            dtCoper = b.GetCoperBasedOnCategory(dtoVisit.InsuranceNo, dr("ProcPdCode"))
                             If dtCoper.Rows.Count > 0 Then
                                 If dtCoper.Rows(0)("INC_EXCLUDELIMIT") = "Y" Then
                                     dr("ExcludeCreditLimit") = "Y"
