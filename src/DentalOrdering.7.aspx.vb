@@ -82,7 +82,7 @@ Partial Class EMR_DentalOrdering
                 Dim c As Control = rptItemSelection.Controls(rptItemSelection.Controls.Count - 1).Controls(0)
 
                 'Checks whether diagnosis with same icd code, tooth no and surface is already added
-                If dtDiagnosis.Select("ICD_CODE='" & CType(c.FindControl("txtICD"), HtmlInputText).Value.Replace("'", "''") & "' and ToothNo= '" & hidDiagToothNo.Value.Replace("'", "''") & "' and surface='" & hidSurface.Value.Replace("'", "''") & "'").Count = 0 Then
+                If dtDiagnosis.Select("ICD_CODE='" & CType(c.FindControl("txtICD"), HtmlInputText).Value.Replace("'", "''") & "' and ToothNo= '" & hidDiagToothNo.Value.Replace("'", "''") & "' and surface='" & hidDiagSurface.Value.Replace("'", "''") & "'").Count = 0 Then
                     rowDiagnosis = dtDiagnosis.NewRow
                     SlNo = SlNo + 1
                     rowDiagnosis("SlNo") = SlNo

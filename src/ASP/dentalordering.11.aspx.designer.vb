@@ -264,6 +264,8 @@ Partial Public Class emr_dentalordering_aspx
         parser.AddParsedSubObject(principalItem)
         Dim secondaryItem As ListItem = __BuildControl__control125()
         parser.AddParsedSubObject(secondaryItem)
+        ' Mono's HtmlSelect drops its options on every DataBind unless they come from a DataSource.
+        ctl.DataSource = New ListItem() {principalItem, secondaryItem}
         Return ctl
     End Function
 
@@ -296,6 +298,7 @@ Partial Public Class emr_dentalordering_aspx
         parser.AddParsedSubObject(provisionalItem)
         Dim finalItem As ListItem = __BuildControl__control128()
         parser.AddParsedSubObject(finalItem)
+        ctl.DataSource = New ListItem() {provisionalItem, finalItem}
         Return ctl
     End Function
 

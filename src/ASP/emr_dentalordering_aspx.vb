@@ -563,6 +563,10 @@ Namespace ASP
             parser.AddParsedSubObject(principalItem)
             secondaryItem = __BuildControl__control103()
             parser.AddParsedSubObject(secondaryItem)
+            ' Mono's HtmlSelect drops its options on every DataBind unless they come from a DataSource.
+            ctrl.DataSource = New ListItem() {principalItem, secondaryItem}
+            ctrl.DataTextField = "Text"
+            ctrl.DataValueField = "Value"
             Return ctrl
         End Function
 
@@ -599,6 +603,9 @@ Namespace ASP
             parser.AddParsedSubObject(provisionalItem)
             finalItem = __BuildControl__control106()
             parser.AddParsedSubObject(finalItem)
+            ctrl.DataSource = New ListItem() {provisionalItem, finalItem}
+            ctrl.DataTextField = "Text"
+            ctrl.DataValueField = "Value"
             Return ctrl
         End Function
 
