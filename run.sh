@@ -10,7 +10,7 @@ www=$RUN_DIR/www; ftp=$RUN_DIR/ftp
 export MONO_IOMAP=all
 
 dotnet build "$here/src/App.vbproj" -c Release -o "$RUN_DIR/build" -v q -nologo
-mkdir -p "$www/bin" "$www/App_Data" "$www/Documents/Temp" "$ftp" "$RUN_DIR/nginx-tmp"
+mkdir -p "$www/bin" "$www/App_Data" "$www/Documents/Temp" "$ftp/PatientDocs" "$RUN_DIR/nginx-tmp"
 cp "$RUN_DIR/build/App.dll" "$www/bin/"
 cp "$here/web/web.config" "$www/"
 if [ ! -f "$www/App_Data/dental.db" ]; then

@@ -381,7 +381,7 @@ Partial Public Class EMR_DentalOrdering
 
             If (response.StatusCode = FtpStatusCode.ActionNotTakenFileUnavailable) Then
 
-                If (InStr(response.StatusDescription, "The system cannot find the path specified", CompareMethod.Binary) > 0) Then
+                If (InStr(response.StatusDescription, "The system cannot find the path specified", CompareMethod.Binary) > 0 OrElse InStr(response.StatusDescription, "No such file or directory", CompareMethod.Binary) > 0) Then
                     If (FolderCreate(patientfolder, userName, pass, ftpPath, patientfolder)) Then
                         exMsg = folder_name.Replace(hdnOpnKey.Value & "/", "")
                         If (FolderCreate(exMsg, userName, pass, ftpPath, patientfolder)) Then
@@ -488,7 +488,7 @@ Partial Public Class EMR_DentalOrdering
             Dim OpnKey As Long = New OpConsultBLL().GetOpConsultation(VisitSlNo, PtNo, DoCode, "N").OpnKey
             Dim request As System.Net.FtpWebRequest = DirectCast(System.Net.WebRequest.Create(strftpPath & "/" & keyFolder & PtNo & "/Dental/" & OpnKey & "/" & FileName), System.Net.FtpWebRequest)
             request.Credentials = New System.Net.NetworkCredential(strftpUser, strftppass)
-            request.Method = System.Net.WebRequestMethods.Ftp.GetFileSize
+            request.Method = System.Net.WebRequestMethods.Ftp.GetDateTimestamp
             request.KeepAlive = False
             Using response As System.Net.FtpWebResponse = DirectCast(request.GetResponse(), System.Net.FtpWebResponse)
             End Using
