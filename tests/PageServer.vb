@@ -133,5 +133,6 @@ Public Class PageServer
     Public Sub Dispose() Implements IDisposable.Dispose
         Process.Start("kill", "-TERM " & _process.Id).WaitForExit()
         _process.WaitForExit(20000)
+        Directory.Delete(RunDir, True)
     End Sub
 End Class
