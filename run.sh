@@ -17,7 +17,7 @@ if [ ! -f "$www/App_Data/dental.db" ]; then
     sqlite3 "$www/App_Data/dental.db" < "$here/db/schema.sql"
     sed -e "s/@FTP_PORT@/$FTP_PORT/g" -e "s/@HTTP_PORT@/$HTTP_PORT/g" "$here/db/seed.sql" | sqlite3 "$www/App_Data/dental.db"
 fi
-sed -e "s#@RUN_DIR@#$RUN_DIR#g" -e "s#@WWW@#$www#g" -e "s#@FTP_ROOT@#$ftp#g" \
+sed -e "s#@RUN_DIR@#$RUN_DIR#g" -e "s#@WWW@#$www#g" -e "s#@FTP_ROOT@#$ftp#g" -e "s/@USER@/$(id -un)/g" \
     -e "s/@HTTP_PORT@/$HTTP_PORT/g" -e "s/@FCGI_PORT@/$FCGI_PORT/g" "$here/conf/nginx.conf" > "$RUN_DIR/nginx.conf"
 
 pids=()

@@ -22,6 +22,9 @@ Public Class PageServer
         Do Until File.Exists(Path.Combine(root, "run.sh"))
             root = Path.GetDirectoryName(root.TrimEnd("/"c))
         Loop
+        ' Only its owner may enter the run folder, as with a clone in a home folder.
+        Directory.CreateDirectory(RunDir)
+        Process.Start("chmod", "700 " & RunDir).WaitForExit()
         Dim httpPort As Integer = FreePort()
         BaseUrl = "http://127.0.0.1:" & httpPort
         Dim info As New ProcessStartInfo("bash", Path.Combine(root, "run.sh")) With {.UseShellExecute = False, .RedirectStandardOutput = True}
