@@ -189,7 +189,7 @@ Namespace ASP
             ' other value leaves the quantity editable. Browsers do not post disabled inputs, so a
             ' locked row sends no quantity back. Any change to this rule must also be made in the
             ' two copies for remarks and date.
-            __ctrl1.Disabled = CBool(IIf(((Container.DataItem("Billed") = "Y") Or (Container.DataItem("ApprovalStatus") = "Y") Or (Container.DataItem("ApprovalStatus") = "S") Or (Container.DataItem("ApprovalStatus") = "R")), "true", "false"))
+            __ctrl1.Disabled = CBool(IIf(((Convert.ToString(Container.DataItem("Billed")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "S") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "R")), "true", "false"))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -221,7 +221,7 @@ Namespace ASP
 
             __ctrl1.Value = Convert.ToString(Container.DataItem("Remarks"), System.Globalization.CultureInfo.CurrentCulture)
             ' Uses the same lock rule as quantity. A locked row posts no remarks.
-            __ctrl1.Disabled = CBool(IIf(((Container.DataItem("Billed") = "Y") Or (Container.DataItem("ApprovalStatus") = "Y") Or (Container.DataItem("ApprovalStatus") = "S") Or (Container.DataItem("ApprovalStatus") = "R")), "true", "false"))
+            __ctrl1.Disabled = CBool(IIf(((Convert.ToString(Container.DataItem("Billed")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "S") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "R")), "true", "false"))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -265,7 +265,7 @@ Namespace ASP
             ' and four-digit year in another form.
             __ctrl1.Value = Convert.ToString(CDate(Container.DataItem("DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture), System.Globalization.CultureInfo.CurrentCulture)
             ' Uses the same lock rule as quantity and remarks.
-            __ctrl1.Disabled = CBool(IIf(((Container.DataItem("Billed") = "Y") Or (Container.DataItem("ApprovalStatus") = "Y") Or (Container.DataItem("ApprovalStatus") = "S") Or (Container.DataItem("ApprovalStatus") = "R")), "true", "false"))
+            __ctrl1.Disabled = CBool(IIf(((Convert.ToString(Container.DataItem("Billed")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "S") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "R")), "true", "false"))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
@@ -438,15 +438,15 @@ Namespace ASP
             Dim Container As System.Web.UI.WebControls.RepeaterItem
             Container = CType(__ctrl1.BindingContainer, System.Web.UI.WebControls.RepeaterItem)
 
-            __ctrl1.ImageUrl = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "../Img/Billed.png", "../Img/boxclose.png"), System.Globalization.CultureInfo.CurrentCulture)
+            __ctrl1.ImageUrl = Convert.ToString(IIf(Convert.ToString(Container.DataItem("Billed")) = "Y", "../Img/Billed.png", "../Img/boxclose.png"), System.Globalization.CultureInfo.CurrentCulture)
             ' rptDentOrder_ItemCommand splits this on commas: PO_SLNO, PR_SLNO, ProcPdCode, the date in
             ' the same dd/MM/yyyy invariant form as hidRptDate, INC_SLNO, ToothSlno.
             __ctrl1.CommandArgument = Container.DataItem("PO_SLNO") & "," & Container.DataItem("PR_SLNO") & "," & Container.DataItem("ProcPdCode") & "," & CDate(Container.DataItem("DATE")).ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "," & Container.DataItem("INC_SLNO") & "," & Container.DataItem("ToothSlno")
-            __ctrl1.CommandName = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "Billed", "DeleteRow"), System.Globalization.CultureInfo.CurrentCulture)
-            __ctrl1.ToolTip = Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "Billed", "Cancel"), System.Globalization.CultureInfo.CurrentCulture)
-            CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("style", Convert.ToString(IIf(Container.DataItem("Billed") = "Y", "border: none;", "border: none;cursor:pointer;"), System.Globalization.CultureInfo.CurrentCulture))
+            __ctrl1.CommandName = Convert.ToString(IIf(Convert.ToString(Container.DataItem("Billed")) = "Y", "Billed", "DeleteRow"), System.Globalization.CultureInfo.CurrentCulture)
+            __ctrl1.ToolTip = Convert.ToString(IIf(Convert.ToString(Container.DataItem("Billed")) = "Y", "Billed", "Cancel"), System.Globalization.CultureInfo.CurrentCulture)
+            CType(__ctrl1, System.Web.UI.IAttributeAccessor).SetAttribute("style", Convert.ToString(IIf(Convert.ToString(Container.DataItem("Billed")) = "Y", "border: none;", "border: none;cursor:pointer;"), System.Globalization.CultureInfo.CurrentCulture))
             ' Hidden on an unbilled row whose approval is approved, sent or rejected.
-            __ctrl1.Visible = CBool(IIf(((Container.DataItem("ApprovalStatus") = "Y") Or (Container.DataItem("ApprovalStatus") = "S") Or (Container.DataItem("ApprovalStatus") = "R")) And (Container.DataItem("Billed") = "N"), "false", "true"))
+            __ctrl1.Visible = CBool(IIf(((Convert.ToString(Container.DataItem("ApprovalStatus")) = "Y") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "S") Or (Convert.ToString(Container.DataItem("ApprovalStatus")) = "R")) And (Convert.ToString(Container.DataItem("Billed")) = "N"), "false", "true"))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>
