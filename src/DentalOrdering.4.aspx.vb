@@ -27,6 +27,15 @@ Partial Class EMR_DentalOrdering
             ' hdnOpnKey field. This means hdnOpnKey must already hold its value when this runs.
             dtGetExam = objDentalBll.GetDentalExam(Request.Item("Pt_no"), Request.Item("VisitNo"), Request.Item("DoCode"), hdnOpnKey.Value)
             If (dtGetExam.Rows.Count > 0) Then
+                ' Every column is read as text, with a null column read as an empty string.
+                Dim dtExamText As New DataTable
+                For Each col As DataColumn In dtGetExam.Columns
+                    dtExamText.Columns.Add(col.ColumnName, GetType(String))
+                Next
+                For Each row As DataRow In dtGetExam.Rows
+                    dtExamText.Rows.Add(row.ItemArray.Select(Function(v) CObj(If(IsDBNull(v), "", Convert.ToString(v)))).ToArray())
+                Next
+                dtGetExam = dtExamText
                 ' Columns are copied one by one in a fixed order. An exception stops the copy
                 ' partway, leaving earlier fields filled and later ones unchanged, and is then
                 ' only logged.
@@ -213,7 +222,7 @@ Partial Class EMR_DentalOrdering
                 LLRMobL7.Value = dtGetExam.Rows(0)("LLINGBUC_LMOB7")
                 LLRMobL8.Value = dtGetExam.Rows(0)("LLINGBUC_LMOB8")
 
-                ' Unlike the per-tooth fields, these three map a null column to an empty string.
+                ' Like the per-tooth fields, these three map a null column to an empty string.
                 ' IIf evaluates both branches, so the column is read even when null; reading a
                 ' null cell does not throw.
                 TxtTreatmentplan.Value = IIf(IsDBNull(dtGetExam.Rows(0)("PCC_TREATMENTPLAN")), "", dtGetExam.Rows(0)("PCC_TREATMENTPLAN"))
