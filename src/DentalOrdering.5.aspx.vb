@@ -58,7 +58,7 @@ Partial Class EMR_DentalOrdering
                 RunScript("ShowError('Error','Failed to Save Examination Entry');", False)
                 Return False
             End If
-        Catch ex As System.Net.WebException
+        Catch ex As Exception
             RunScript("ShowError('Error','Failed to Save Examination Entry');", False)
             objFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Current.Request.RawUrl, ex, "", "")
 
