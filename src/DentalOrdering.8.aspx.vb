@@ -137,10 +137,10 @@ Partial Class EMR_DentalOrdering
                             PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ICD_DESC"))) & "</td>"
                             ' A level of "1" shows as Principal and any other value as Secondary.
                             ' A null level shows blank.
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & IIf(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_LEVEL")), IIf(dtbindDiagnosis.Rows(interval)("ICD_LEVEL") = "1", "Principal", "Secondary"), "") & " </td>"
+                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_LEVEL")), If(dtbindDiagnosis.Rows(interval)("ICD_LEVEL") = "1", "Principal", "Secondary"), "") & " </td>"
                             ' A type of "1" shows as Provisional and any other value as Final. A
                             ' null type shows blank.
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & IIf(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_TYPE")), IIf(dtbindDiagnosis.Rows(interval)("ICD_TYPE") = "1", "Provisional", "Final"), "") & "</td>"
+                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_TYPE")), If(dtbindDiagnosis.Rows(interval)("ICD_TYPE") = "1", "Provisional", "Final"), "") & "</td>"
                             PreviosPrescription = PreviosPrescription & "</tr>"
                         Next
                         PreviosPrescription = PreviosPrescription & "</tbody>"
