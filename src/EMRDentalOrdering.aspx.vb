@@ -272,10 +272,9 @@ Partial Class EMR_DentalOrdering
                 Return False
             End If
 
-        Catch ex As WebException
-            ' Only WebException reaches this handler. The Exception thrown for an unparseable
-            ' visit date, and any other exception type, leave this method without the error script
-            ' or the log entry written below.
+        Catch ex As Exception
+            ' Any exception reaches this handler, including the one thrown for an unparseable
+            ' visit date, so each shows the error script and writes the log entry below.
             RunScript("ShowError('Error','Failed to Save Examination Chart');", False)
             ' The log line records the method name, the exception message and the raw request URL,
             ' so the failing page and query string can be traced.
