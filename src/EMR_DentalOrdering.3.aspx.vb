@@ -30,9 +30,8 @@ Partial Class EMR_DentalOrdering
         objGenFn = New GenFunction
 
         Try
-            ' The visit date must be day-first (dd/MM/yyyy). This plain Exception is not a
-            ' WebException, so the catch below skips it and it reaches the caller with no error
-            ' script and no log entry.
+            ' The visit date must be day-first (dd/MM/yyyy). This Exception is handled by the
+            ' catch below, which shows the error script, writes a log entry and returns False.
             If objGenFn.ConvertToDate(Request("VisitDate"), dentVisitDate, "dd/MM/yyyy") = False Then
                 Throw New Exception("Invalid Visit Date")
             End If
@@ -273,9 +272,9 @@ Partial Class EMR_DentalOrdering
                 Return False
             End If
 
-        Catch ex As WebException
-            ' Only WebException is caught. Any other failure, such as the date check above,
-            ' propagates unhandled, with no error script and no log entry.
+        Catch ex As Exception
+            ' Any failure, such as the date check above, shows the error script, is logged and
+            ' returns False.
             RunScript("ShowError('Error','Failed to Save Examination Chart');", False)
             ' The log line records the method name, the message and the raw URL, for example
             ' "Method : SaveDentalExam , Exception: <message> Exception Path : <raw url>".
