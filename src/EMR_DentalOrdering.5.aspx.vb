@@ -44,6 +44,7 @@ Partial Class EMR_DentalOrdering
                     dtTemp.Columns.Add("Qty")
                     dtTemp.Columns.Add("Remarks")
                     dtTemp.Columns.Add("Date")
+                    dtTemp.Columns("Date").DataType = System.Type.GetType("System.DateTime")
                     dtTemp.Columns.Add("CPT")
                     dtTemp.Columns.Add("Rate")
                     dtTemp.Columns.Add("Billed")
