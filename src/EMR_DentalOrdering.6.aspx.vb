@@ -43,6 +43,7 @@ Partial Public Class EMR_DentalOrdering
                 dtcopy.Columns.Add("Qty")
                 dtcopy.Columns.Add("Remarks")
                 dtcopy.Columns.Add("Date")
+                dtcopy.Columns("Date").DataType = Type.GetType("System.DateTime")
                 dtcopy.Columns.Add("CPT")
                 dtcopy.Columns.Add("Rate")
                 dtcopy.Columns.Add("Billed")
@@ -139,6 +140,9 @@ Partial Public Class EMR_DentalOrdering
                         Else
 
                             col = 1
+                            If Not clsfun.ConvertToDate(CType(rptDentOrder.Items(i).FindControl("hidRptDate"), HtmlInputHidden).Value, pRowDate, "dd/MM/yyyy") Then
+                                Throw New Exception("Invalid Date")
+                            End If
                             Expr = "ProcPdCode = '" & arrdentalOrder(2).Replace("'", "''") & "' and NewDate >='" & pRowDate & "' "
                             If dt.Select(Expr).Count > 0 Then
                                 dt = dt.Select(Expr).CopyToDataTable()
