@@ -55,44 +55,44 @@ Partial Class EMR_DentalOrdering
                     If dt.Rows.Count > 0 Then
                         If IsDBNull(dt.Rows(0)("PCC_EXAMMINATION")) = False Then
                             htmlVisitEntrySummary = "<div class='SubText'> Examination </div><br/>"
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PCC_EXAMMINATION")) = True, "", dt.Rows(0)("PCC_EXAMMINATION")) & "<br/>"
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PCC_EXAMMINATION")) = True, "", HttpUtility.HtmlEncode(dt.Rows(0)("PCC_EXAMMINATION").ToString())) & "<br/>"
                         End If
 
                         If IsDBNull(dt.Rows(0)("RH_CODE")) = False Or IsDBNull(dt.Rows(0)("PCC_PREVEXAMINREMARKS")) = False Then
                             htmlVisitEntrySummary += "<div class='SubText'> Previous Examination </div><br/>"
                             htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("RH_CODE")) = True, "", "<b>Ref. Hospital: </b>" + LoadRefHospital(dt.Rows(0)("RH_CODE").ToString) + "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PCC_PREVEXAMINREMARKS")) = True, "", "<b>Previous Examination: </b><br/>" & dt.Rows(0)("PCC_PREVEXAMINREMARKS")) & "<br/>"
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PCC_PREVEXAMINREMARKS")) = True, "", "<b>Previous Examination: </b><br/>" & HttpUtility.HtmlEncode(dt.Rows(0)("PCC_PREVEXAMINREMARKS").ToString())) & "<br/>"
                         End If
 
-                        If (dt.Rows(0)("LYM_SYMM") = "Y" Or dt.Rows(0)("LYM_SWEL") = "Y" Or dt.Rows(0)("LYM_PAIN") = "Y" Or IsDBNull(dt.Rows(0)("LYM_OTH")) = False) Then
+                        If (dt.Rows(0)("LYM_SYMM").ToString() = "Y" Or dt.Rows(0)("LYM_SWEL").ToString() = "Y" Or dt.Rows(0)("LYM_PAIN").ToString() = "Y" Or IsDBNull(dt.Rows(0)("LYM_OTH")) = False) Then
                             htmlVisitEntrySummary += "<div class='SubText'> Extra Oral Exam </div><br/>"
-                            htmlVisitEntrySummary &= IIf(dt.Rows(0)("LYM_SYMM") = "Y", "<b>Lymph Nodes: </b> A Symmmetries,", "") & IIf(dt.Rows(0)("LYM_SWEL") = "Y", " Swelling,", "") & IIf(dt.Rows(0)("LYM_PAIN") = "Y", " Pain", "") & "<br/>"
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("LYM_OTH")) = True, "", "<b>Other details: </b>" & dt.Rows(0)("LYM_OTH")) & "<br/>"
+                            htmlVisitEntrySummary &= IIf(dt.Rows(0)("LYM_SYMM").ToString() = "Y", "<b>Lymph Nodes: </b> A Symmmetries,", "") & IIf(dt.Rows(0)("LYM_SWEL").ToString() = "Y", " Swelling,", "") & IIf(dt.Rows(0)("LYM_PAIN").ToString() = "Y", " Pain", "") & "<br/>"
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("LYM_OTH")) = True, "", "<b>Other details: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("LYM_OTH").ToString())) & "<br/>"
                         End If
 
                         If IsDBNull(dt.Rows(0)("IO_LIPS")) = False Or IsDBNull(dt.Rows(0)("IO_CHEEKS")) = False Or IsDBNull(dt.Rows(0)("IO_TONQUE")) = False Or IsDBNull(dt.Rows(0)("IO_PHARYNX")) = False Or IsDBNull(dt.Rows(0)("IO_FOM")) = False Or IsDBNull(dt.Rows(0)("IO_OTHERS")) = False Then
                             htmlVisitEntrySummary += "<div class='SubText'> Intra Oral Exam </div><br/>"
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_LIPS")) = True, "", "<b>Lips: </b>" & dt.Rows(0)("IO_LIPS") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_CHEEKS")) = True, "", "<b>Cheeks: </b>" & dt.Rows(0)("IO_CHEEKS") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_TONQUE")) = True, "", "<b>Tongue: </b>" & dt.Rows(0)("IO_TONQUE") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_PHARYNX")) = True, "", "<b>Pharynx: </b>" & dt.Rows(0)("IO_PHARYNX") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_FOM")) = True, "", "<b>FOM: </b>" & dt.Rows(0)("IO_FOM") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_OTHERS")) = True, "", "<b>Other details: </b>" & dt.Rows(0)("IO_OTHERS")) & "<br/>"
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_LIPS")) = True, "", "<b>Lips: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_LIPS").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_CHEEKS")) = True, "", "<b>Cheeks: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_CHEEKS").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_TONQUE")) = True, "", "<b>Tongue: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_TONQUE").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_PHARYNX")) = True, "", "<b>Pharynx: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_PHARYNX").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_FOM")) = True, "", "<b>FOM: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_FOM").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("IO_OTHERS")) = True, "", "<b>Other details: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("IO_OTHERS").ToString())) & "<br/>"
                         End If
 
                         If IsDBNull(dt.Rows(0)("GST_ENTRY")) = False Or IsDBNull(dt.Rows(0)("PS_COLOR")) = False Or IsDBNull(dt.Rows(0)("PS_MARGINS")) = False Or IsDBNull(dt.Rows(0)("PS_PAPILLAE")) = False Or IsDBNull(dt.Rows(0)("PS_CONSISTANCY")) = False Or IsDBNull(dt.Rows(0)("PS_ARCHI")) = False Then
                             htmlVisitEntrySummary += "<div class='SubText'> PerioDontal Screening </div><br/>"
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("GST_ENTRY")) = True, "", "<b>Gingival Soft Tissue: </b>" & dt.Rows(0)("GST_ENTRY") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_COLOR")) = True, "", "<b>Color: </b>" & dt.Rows(0)("PS_COLOR") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_MARGINS")) = True, "", "<b>Margins: </b>" & dt.Rows(0)("PS_MARGINS") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_PAPILLAE")) = True, "", "<b>Papillae: </b>" & dt.Rows(0)("PS_PAPILLAE") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_CONSISTANCY")) = True, "", "<b>Consistency: </b>" & dt.Rows(0)("PS_CONSISTANCY") & "<br/>")
-                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_ARCHI")) = True, "", "<b>Architecture </b>" & dt.Rows(0)("PS_ARCHI")) & "<br/>"
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("GST_ENTRY")) = True, "", "<b>Gingival Soft Tissue: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("GST_ENTRY").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_COLOR")) = True, "", "<b>Color: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("PS_COLOR").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_MARGINS")) = True, "", "<b>Margins: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("PS_MARGINS").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_PAPILLAE")) = True, "", "<b>Papillae: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("PS_PAPILLAE").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_CONSISTANCY")) = True, "", "<b>Consistency: </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("PS_CONSISTANCY").ToString()) & "<br/>")
+                            htmlVisitEntrySummary &= IIf(IsDBNull(dt.Rows(0)("PS_ARCHI")) = True, "", "<b>Architecture </b>" & HttpUtility.HtmlEncode(dt.Rows(0)("PS_ARCHI").ToString())) & "<br/>"
                         End If
 
-                        If (dt.Rows(0)("P_BLEEDING") = "Y" Or dt.Rows(0)("P_SUPRESSION") = "Y" Or dt.Rows(0)("P_POCKETING") = "Y") Then
+                        If (dt.Rows(0)("P_BLEEDING").ToString() = "Y" Or dt.Rows(0)("P_SUPRESSION").ToString() = "Y" Or dt.Rows(0)("P_POCKETING").ToString() = "Y") Then
                             htmlVisitEntrySummary += "<div class='SubText'> Probing </div><br/>"
-                            htmlVisitEntrySummary &= IIf(dt.Rows(0)("P_BLEEDING") = "Y", "<b>Lymph Nodes: </b> Bleeding", "") & IIf(dt.Rows(0)("P_SUPRESSION") = "Y", ", Supression", "") & IIf(dt.Rows(0)("P_POCKETING") = "Y", ", Pocketing", "") & "<br/>"
+                            htmlVisitEntrySummary &= IIf(dt.Rows(0)("P_BLEEDING").ToString() = "Y", "<b>Lymph Nodes: </b> Bleeding", "") & IIf(dt.Rows(0)("P_SUPRESSION").ToString() = "Y", ", Supression", "") & IIf(dt.Rows(0)("P_POCKETING").ToString() = "Y", ", Pocketing", "") & "<br/>"
                         End If
                         If htmlVisitEntrySummary <> "" Then
                             htmlVisitEntrySummary += "<br/><br/>"
