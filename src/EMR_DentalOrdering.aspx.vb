@@ -334,7 +334,9 @@ Partial Class EMR_DentalOrdering
                 DocIdNew = DirectoryName & Request("PT_NO") & "/Dental/" & DocIdNew & "/"
                 Ress = FileUpload(FileName, tempDir, DocIdNew, DirectoryName + Request("PT_NO") + "/")
 
-                If Ress Then
+                If Not Ress Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
             If hidLBRExamImageData.Value <> "" Then
@@ -366,7 +368,9 @@ Partial Class EMR_DentalOrdering
                 DocIdNew = DirectoryName & Request("PT_NO") & "/Dental/" & DocIdNew & "/"
                 Ress = FileUpload(FileName, tempDir, DocIdNew, DirectoryName + Request("PT_NO") + "/")
 
-                If Ress Then
+                If Not Ress Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
@@ -399,7 +403,9 @@ Partial Class EMR_DentalOrdering
                 DocIdNew = DirectoryName & Request("PT_NO") & "/Dental/" & DocIdNew & "/"
                 Ress = FileUpload(FileName, tempDir, DocIdNew, DirectoryName + Request("PT_NO") + "/")
 
-                If Ress Then
+                If Not Ress Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
@@ -432,7 +438,9 @@ Partial Class EMR_DentalOrdering
                 DocIdNew = DirectoryName & Request("PT_NO") & "/Dental/" & DocIdNew & "/"
                 Ress = FileUpload(FileName, tempDir, DocIdNew, DirectoryName + Request("PT_NO") + "/")
 
-                If Ress Then
+                If Not Ress Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
