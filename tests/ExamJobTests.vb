@@ -91,11 +91,21 @@ Public Class ExamJobTests
         Assert.Equal({"Crown on 36 after the patient's consent", "Scaling"}, {exam("PCC_TREATMENTPLAN"), exam("PCC_PREVTREATMENTPLAN")})
     End Sub
 
+    ''' <summary>J2, J3: a visit date not in dd/MM/yyyy fails the save with its message, not with an error page.</summary>
+    <Fact>
+    Public Sub AnUnreadableVisitDateFailsTheSaveWithItsMessage()
+        Dim url As String = S.PageUrl().Replace(PageServer.VisitDate, "3/2/2025")
+        Dim html As String = S.Send(url, Nothing)
+        Assert.Contains("ShowError('Error','Failed to Save Examination Entry');", S.PostBack(url, html, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "ExmEntry"}}))
+        Assert.Contains("ShowError('Error','Failed to Save Examination Chart');", S.PostBack(url, html, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Exam"}}))
+    End Sub
+
     ''' <summary>J11: btnLoadPreviousData per tab; the drawings come from the FTP server when there, else the blank charts.</summary>
     <Fact>
     Public Sub LoadsTheEarlierVisitsDataForEachTab()
         ' V0001's charts, and on the FTP server only its upper buccal drawings.
         S.Query("INSERT INTO ExamEntryDentalExam (GI_SLNO, PCN_UBUCEXAM_RPOC1) VALUES (1, 6); INSERT INTO DentalExam (GI_SLNO, PCC_TREATMENTPLAN) VALUES (1, 'Root canal on 36')")
+        S.Query("UPDATE DentalExamEntry SET IO_LIPS = 'Ulcer <3 mm & red' WHERE GI_SLNO = 1")
         Directory.CreateDirectory(Path.GetDirectoryName(FtpFile(1, "x")))
         File.WriteAllText(FtpFile(1, "P0001-UpperBuccalRgtExam.png"), "earlier exam drawing")
         File.WriteAllText(FtpFile(1, "P0001-UpperBuccalRgt.png"), "earlier treatment drawing")
@@ -111,6 +121,7 @@ Public Class ExamJobTests
 
             Dim entry As String = loadPrevious("ExmEntry")
             Assert.Matches("id=""divExmEntrySummary""[^>]*>.*06/01/2025.*Deep caries on 36", entry)
+            Assert.Contains("<b>Lips: </b>Ulcer &lt;3 mm &amp; red<br/>", entry)
             Assert.Contains("id='imgPrevUpperBuccalRgtExam' src='" & web & "P0001-UpperBuccalRgtExam.png'", entry)
             Assert.Contains("id='imgPrevLowerBuccalRgtExam' src='../Documents/Temp/LowerBuccalRight.png'", entry)
             Assert.Equal("earlier exam drawing", S.Send(web & "P0001-UpperBuccalRgtExam.png", Nothing))
@@ -123,7 +134,7 @@ Public Class ExamJobTests
             ' Only earlier visits: the current visit's own records never show.
             Assert.All({order, diagnosis, entry, treatment}, Sub(r) Assert.DoesNotContain("id='hdnVisitSlNo' value='V0002'", r))
         Finally
-            S.Query("DELETE FROM ExamEntryDentalExam WHERE GI_SLNO = 1; DELETE FROM DentalExam WHERE GI_SLNO = 1")
+            S.Query("DELETE FROM ExamEntryDentalExam WHERE GI_SLNO = 1; DELETE FROM DentalExam WHERE GI_SLNO = 1; UPDATE DentalExamEntry SET IO_LIPS = 'Normal' WHERE GI_SLNO = 1")
             File.Delete(FtpFile(1, "P0001-UpperBuccalRgtExam.png"))
             File.Delete(FtpFile(1, "P0001-UpperBuccalRgt.png"))
         End Try

@@ -97,6 +97,19 @@ Public Class OrderJobTests
         Assert.Empty(Saved("DP013", "46"))
     End Sub
 
+    ''' <summary>With FutureEnable, a line for a tooth the procedure already has is dated the day after that procedure's latest line.</summary>
+    <Fact>
+    Public Sub AFutureLineFollowsTheLatestLineOfItsProcedure()
+        Dim html As String = Add(Add(S.Send(S.PageUrl(), Nothing), "DP005", "11", "3"), "DP005", "12", "4")
+        For Each dated In {({"11", "30/12/2025"}), ({"12", "05/01/2026"})}
+            html = Text.RegularExpressions.Regex.Replace(html, "(name=""" & Text.RegularExpressions.Regex.Escape(Line(html, "DP005", dated(0))("Row")) & "\$hidRptDate""[^>]*value="")[^""]*", "${1}" & dated(1))
+        Next
+        Dim button As String = Text.RegularExpressions.Regex.Match(html, "name=""(grdItemSelection\$\w+\$btnAdd)""[^>]*data-pdcode=""DP005""").Groups(1).Value
+        Dim added As String = S.PostBack(S.PageUrl("&FutureEnable=Y"), html, "", New Dictionary(Of String, String) From {
+            {"hidActiveMenu", "Order"}, {"hidToothNo", "11"}, {"hidSurface", "O"}, {"hidToothSlNo", "3"}, {button & ".x", "4"}, {button & ".y", "4"}})
+        Assert.Equal({"30/12/2025", "05/01/2026", "06/01/2026"}, Lines(added).Where(Function(l) l("hidProcPdCode") = "DP005").Select(Function(l) l("hidRptDate")))
+    End Sub
+
     ''' <summary>A pick of two teeth is two units, and DP004 is outside the OP limit in the visit insurance's category (CAT-A).</summary>
     <Fact>
     Public Sub AddedLineCountsEveryToothAndTakesItsProcedureCategoryRule()
