@@ -16,9 +16,7 @@ Partial Public Class EMR_DentalOrdering
     Private Sub GetDentalExamEntry()
         Dim objGenFun As New GenFunction
         Dim objDen As New DentalOrderingBLL
-        Dim objPatient As New PatientBLL
         Dim tblgetden As New DataTable
-        Dim tblopdetails As New DataTable
         Try
             tblgetden = objDen.GetDentalExamEntry(Request("Pt_no"), Request("VisitNo"), Request("DoCode"), CLng(hdnOpnKey.Value))
             If tblgetden.Rows.Count > 0 Then

@@ -26,9 +26,7 @@ Partial Public Class EMR_DentalOrdering
     Private Sub GetDentalExamEntryCanvasValues()
         Dim objGenFunctions As New GenFunction
         Dim objDentalOrderingBLL = New DentalOrderingBLL()
-        Dim objPatientBLL = New PatientBLL()
         Dim dtblDentalExamValues As New DataTable()
-        Dim dtblDentalPtValues As New DataTable()
         Try
             ' CLng throws when hdnOpnKey holds an empty or non-numeric value, so the key must be
             ' set before this runs. Request(...) searches the query string, form, cookies and

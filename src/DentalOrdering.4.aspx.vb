@@ -19,9 +19,7 @@ Partial Class EMR_DentalOrdering
     Private Sub GetDentalExam()
         Dim oGenFn As New GenFunction
         Dim objDentalBll As New DentalOrderingBLL
-        Dim objPatientbll As New PatientBLL
         Dim dtGetExam As New DataTable
-        Dim dtPatient As New DataTable
         Try
             ' The exam is keyed by the Pt_no, VisitNo and DoCode request values plus the hidden
             ' hdnOpnKey field. This means hdnOpnKey must already hold its value when this runs.

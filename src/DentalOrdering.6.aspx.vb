@@ -17,9 +17,7 @@ Partial Public Class EMR_DentalOrdering
     Private Function LoadPrevExamImages(ByVal sNewFileName As String, ByVal Type As String, ByVal VisitSlNo As String, ByVal DoCode As String) As String
         '' Checking The file exists in ftp.
         Dim sgFullPath As String
-        Dim sHttp As String
         Dim sHttpSrc As String
-        Dim sFolderStr As String
         Dim objSettingsBLL As New SettingsBLL
         Dim objHospitalSettingsDto As New HospitalSettingsDto
         Dim oPatFile As PatientFileBLL
@@ -115,7 +113,6 @@ Partial Public Class EMR_DentalOrdering
     ''' </summary>
     Private Sub CheckForPreviousExamEntries()
         Dim oDentalBLL As New DentalOrderingBLL()
-        Dim oClassFun As New ClassDbFunctions
         Dim DtVisits As New DataTable
         Dim DtPrevEntries As New DataTable
         Dim iCnt As Integer
@@ -162,7 +159,6 @@ Partial Public Class EMR_DentalOrdering
     ''' </summary>
     Private Sub CheckForPreviousTreatmentEntries()
         Dim oDentalBLL As New DentalOrderingBLL()
-        Dim oClassFun As New ClassDbFunctions
         Dim DtVisits As New DataTable
         Dim DtPrevEntries As New DataTable
         Dim iCnt As Integer
@@ -205,7 +201,6 @@ Partial Public Class EMR_DentalOrdering
     ''' </summary>
     Private Sub CheckForPreviousDentalOrders()
         Dim oDentalBLL As New DentalOrderingBLL()
-        Dim oClassFun As New ClassDbFunctions
         Dim DtVisits As New DataTable
         Dim DtPrevEntries As New DataTable
         Dim iCnt As Integer
@@ -296,21 +291,8 @@ Partial Public Class EMR_DentalOrdering
 
     Private Sub CheckCoordsImageMap()
         Try
-            Dim dtExmMstNo As New DataTable
-            Dim dtTrtMstNo As New DataTable
-            Dim dtExmMstNoDet As New DataTable
-            Dim dtExRadioBtn As New DataTable
-            Dim dtTrRadioBtn As New DataTable
-            Dim dtUBRExCoords As New DataTable
-            Dim dtUBRTrtCoords As New DataTable
-            Dim dtLBRExCoords As New DataTable
-            Dim dtLBRTrtCoords As New DataTable
 
             Dim objDentalOrderingBLL As New DentalOrderingBLL
-            Dim objSettingsBLL As New SettingsBLL
-            Dim objHospitalSettingsDto As New HospitalSettingsDto
-            Dim CoordsImageMap As String = ""
-            Dim sType As String = ""
 
             ' Each key is a view prefix (UBR, UPR, LBR, LLR) plus EX or TR; the stored area markup
             ' is replaced by the full image-map HTML built from it.
@@ -352,12 +334,9 @@ Partial Public Class EMR_DentalOrdering
     ''' </summary>
     Public Shared Function GetCoordsImageMap(ByVal map As String, ByRef Type As String) As String
         Try
-            Dim Obj_SelOption As New DentalOrderingBLL()
-            Dim objSettingsBLL As New SettingsBLL
             Dim OpenPoppup As String
             Dim OpenResult As String = ""
             Dim OpenImageMap As String = ""
-            Dim Opearation As Long = 1
             If Type = "UBREX" Then
                 OpenResult = "<map name='UBRExImageMap'>" & map
                 OpenPoppup = "../Documents/Temp/UpperBuccal.png"
@@ -428,12 +407,9 @@ Partial Public Class EMR_DentalOrdering
         Dim oGen As New GenFunction
         Dim oOpConsultBLL As OpConsultBLL
         Dim oOpConsultDto As New OpConsultDto
-        Dim objDataTable As New DataTable
-        Dim objDataTable2 As New DataTable
         Try
             Dim iRowCnt As Integer = 0
             Dim iLevel1 As Integer = 0
-            Dim iCount As Integer
             Dim CoordValues As String = ""
             Dim Coords As String = ""
             Dim dtCoordinates As New DataTable

@@ -24,7 +24,6 @@ Partial Class EMR_DentalOrdering
             Dim SlNo As Integer = 0
             Dim PDFound As Integer = 0
             Dim bllDiagnosis As New IpDiagnosisBLL
-            Dim bllCppDiagnosis As New DiagnosisBLL
 
             ViewState("Added") = ""
 
@@ -258,18 +257,11 @@ Partial Class EMR_DentalOrdering
             Dim diagCodeList As New List(Of DiagnosisDto)()
             Dim bllDiagnosis As New DiagnosisBLL
             Dim docOpConsult As New OpConsultDto
-            Dim bllOpConsult As New OpConsultBLL
             Dim GF As New GenFunction
             Dim dtTemp As DataTable = New DataTable
             Dim strResult As String = ""
             Dim PDFound As Integer = 0
             Dim bll As New DentalOrderingBLL
-            Dim Result As String = ""
-            Dim smDelDoctor As String = ""
-            Dim smDelStaff As String = ""
-            Dim smStfMarkText As String = ""
-            Dim smDesc As String = ""
-            Dim smDocMarkText As String = ""
 
             If rptItemSelection.Items.Count <> 0 AndAlso Not PrincipleDiagnosisIfDoctorSettingsDiagnosisMandatory() Then
                 RunScript("ShowError('Warning','Cannot Save Without a Principal Diagnosis Selected');", False)

@@ -19,16 +19,11 @@ Partial Class EMR_DentalOrdering
         Dim dbDoOrder As New DentalOrderingBLL
         Dim dt, dtbindDiagnosis As DataTable
 
-        Dim dbFunc As New ClassDbFunctions
         dt = New DataTable
         dtbindDiagnosis = New DataTable
 
         Dim Result As Integer
 
-        Dim dto As New VisitDto
-        Dim vdb As New VisitBLL
-        Dim PreviosPrescriptionAvailable As Boolean = False
-        Dim PreviosPrescription As String = ""
 
         Try
             dt = dbDoOrder.GetDentalOpVisits(Request("pt_no"), Request("DoCode"))
@@ -80,12 +75,8 @@ Partial Class EMR_DentalOrdering
         Dim dtbindDiagnosis As New System.Data.DataTable
         Dim dto As New VisitDto
         Dim vdb As New VisitBLL
-        Dim Idb As New InsuranceBLL
-        Dim InsurDto As New InsuranceDto
-        Dim PreviosPrescriptionAvailable As Boolean = False
         Dim i, interval As Integer
         Dim dbFunc As New ClassDbFunctions
-        Dim Str As String = ""
         Dim Vdt As New DataTable
 
         Dim outerDiagnosisHtml, innerDiagnosisHtml As String

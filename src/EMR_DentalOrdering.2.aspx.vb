@@ -19,7 +19,6 @@ Partial Public Class EMR_DentalOrdering
         Dim FileName As String
         Dim keyFolder As String
         Dim FolderName As String
-        Dim dt As New DataTable
 
         Dim filePath As String = Server.MapPath(".") + "\..\Documents\Temp\"
 
@@ -163,7 +162,6 @@ Partial Public Class EMR_DentalOrdering
         Dim FileName As String = ""
         Dim keyFolder As String
         Dim FolderName As String
-        Dim dt As New DataTable
 
         Dim filePath As String = Server.MapPath(".") + "\..\Documents\Temp\"
 
@@ -253,19 +251,11 @@ Partial Public Class EMR_DentalOrdering
     Private Function FileUpload(ByVal FileName As String, ByVal sFilePath As String, ByVal folderName As String, ByVal patientfolder As String) As Boolean
         Dim objPFileBLL As New PatientFileBLL
         Dim objPFileDTO As New PatientFileDto
-        Dim objClsDbFunctions As New ClassDbFunctions
-        Dim objDischargeSumBLL As New DischargeSummaryBLL
-        Dim objdischDiagBLL As New DischargeDiagnosisBLL
-        Dim dt As New DataTable
-        Dim dtImgName As New DataTable
         Dim objGen As New GenFunction
-        Dim dtPhy As New DataTable
-        Dim objPhyFileBll As New PhyFileBLL
         Try
             Dim objSetBLL As New SettingsBLL
             Dim objHospSetDTO As New HospitalSettingsDto
             objHospSetDTO = objSetBLL.GetHospitalSettings()
-            Dim SplitArray(2) As String
             Dim dtftp As New DataTable
             Dim ImgFileName, strftpPath, strftpUser, strftppass As String
             strftpPath = ""
@@ -311,19 +301,11 @@ Partial Public Class EMR_DentalOrdering
     Private Function ReFileUpload(ByVal FileName As String, ByVal sFilePath As String, ByVal folderName As String, ByVal patientfolder As String, ByVal PtNo As String) As Boolean
         Dim objPFileBLL As New PatientFileBLL
         Dim objPFileDTO As New PatientFileDto
-        Dim objClsDbFunctions As New ClassDbFunctions
-        Dim objDischargeSumBLL As New DischargeSummaryBLL
-        Dim objdischDiagBLL As New DischargeDiagnosisBLL
-        Dim dt As New DataTable
-        Dim dtImgName As New DataTable
         Dim objGen As New GenFunction
-        Dim dtPhy As New DataTable
-        Dim objPhyFileBll As New PhyFileBLL
         Try
             Dim objSetBLL As New SettingsBLL
             Dim objHospSetDTO As New HospitalSettingsDto
             objHospSetDTO = objSetBLL.GetHospitalSettings()
-            Dim SplitArray(2) As String
             Dim dtftp As New DataTable
             Dim ImgFileName, strftpPath, strftpUser, strftppass As String
             strftpPath = ""

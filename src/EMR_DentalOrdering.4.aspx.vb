@@ -35,7 +35,6 @@ Partial Class EMR_DentalOrdering
             Dim setBLL = New SettingsBLL()
             Dim setDto As New HospitalSettingsDto()
             setDto = setBLL.GetHospitalSettings()
-            Dim dtinvestool = New DataTable
             Dim gisno As String = "0"
             opDto = opBLL.GetOpConsultation(Request("VisitNo"), Request("pt_no"), Request("DoCode"), "N")
             hdnOpnKey.Value = opDto.OpnKey

@@ -278,7 +278,6 @@ Partial Class EMR_DentalOrdering
         End If
     End Sub
     Private Function CreateLocalImg(ByVal FileUri As String, ByVal FileName As String) As Boolean
-        Dim tempDir As String = Server.MapPath(".") + "\..\Documents\Temp\"
         Try
             Dim localPath As String = GetTempFilePath(FileName)
             If File.Exists(localPath) Then
@@ -297,7 +296,6 @@ Partial Class EMR_DentalOrdering
     Private Function SaveExamEntryDraw() As Boolean
         Dim objOpConsultDTO As New OpConsultDto()
         Dim objOpConsultBLL As New OpConsultBLL()
-        Dim dt As New DataTable()
         Dim tempDir As String = Server.MapPath(".") + "\..\Documents\Temp\"
         Dim FileName, DocIdNew, DirectoryName As String
         Dim Ress As Boolean

@@ -1,5 +1,0 @@
-Namespace Cylaza.Mediware.CAS.Domain
-    ''' <summary>Created by the page; none of its members is used here.</summary>
-    Public Class DischargeSummaryBLL
-    End Class
-End Namespace
