@@ -230,9 +230,9 @@ Partial Class EMR_DentalOrdering
 
     Protected Sub rptItemSelection_ItemDataBound(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.RepeaterItemEventArgs) Handles rptItemSelection.ItemDataBound
         If e.Item.ItemType = ListItemType.Item Or e.Item.ItemType = ListItemType.AlternatingItem Then
-            CType(CType(e.Item.FindControl("cmbLevel"), HtmlSelect), HtmlSelect).Value = CType(CType(e.Item.FindControl("txtLevel"), HtmlInputHidden), HtmlInputHidden).Value
-            CType(CType(e.Item.FindControl("cmbType"), HtmlSelect), HtmlSelect).Value = CType(CType(e.Item.FindControl("txtType"), HtmlInputHidden), HtmlInputHidden).Value
-            If CType(CType(e.Item.FindControl("hidRemoved"), HtmlInputHidden), HtmlInputHidden).Value = "Y" Then
+            CType(e.Item.FindControl("cmbLevel"), HtmlSelect).Value = CType(e.Item.FindControl("txtLevel"), HtmlInputHidden).Value
+            CType(e.Item.FindControl("cmbType"), HtmlSelect).Value = CType(e.Item.FindControl("txtType"), HtmlInputHidden).Value
+            If CType(e.Item.FindControl("hidRemoved"), HtmlInputHidden).Value = "Y" Then
                 e.Item.Visible = False
             End If
         End If
