@@ -82,7 +82,7 @@ Partial Class EMR_DentalOrdering
         Dim outerDiagnosisHtml, innerDiagnosisHtml As String
         innerDiagnosisHtml = ""
         outerDiagnosisHtml = ""
-        Dim PreviosPrescription As String = ""
+        Dim PreviousDiagnosisTable As String = ""
         Try
             Vdt = dbDoOrder.GetDentalOpVisits(Request("pt_no"), Request("DoCode"))
             If Vdt.Rows.Count > 0 Then
@@ -109,43 +109,43 @@ Partial Class EMR_DentalOrdering
                     dto = vdb.GetVisit(Vdt.Rows(i)("VisitSlNo"), Request("Pt_no"), Vdt.Rows(i)("DoCode"), "")
                     dtbindDiagnosis = dbDoOrder.LoadDiagnosis(Request("Pt_no"), Convert.ToString(Vdt.Rows(i)("DoCode")), Convert.ToInt32(Vdt.Rows(i)("OPN_KEY")))
                     If dtbindDiagnosis.Rows.Count > 0 Then
-                        PreviosPrescription = "<table style='table-layout: fixed; padding-top:5px;width:100%;font-size:15px !important;' border='0' id='tblDentPrevDiagnosis' class='TableDataHover CommonTable dataTable'>"
-                        PreviosPrescription = PreviosPrescription & "<thead>"
-                        PreviosPrescription = PreviosPrescription & "<tr class='TableHead'>"
-                        PreviosPrescription = PreviosPrescription & "<th style='' align='center' style='width:10%;'>Tooth #.</th>"
-                        PreviosPrescription = PreviosPrescription & "<th style='' align='center' style='width:10%;'>Surface</th>"
-                        PreviosPrescription = PreviosPrescription & "<th style='' align='left' style='width:10%;'>ICD</th>"
-                        PreviosPrescription = PreviosPrescription & "<th align='left'  style='width:40%;'>Diagnosis Name</th>"
-                        PreviosPrescription = PreviosPrescription & "<th align='left' style='width: 10%'>Level</th>"
-                        PreviosPrescription = PreviosPrescription & "<th align='left' style='width:10%;'>Type</th>"
-                        PreviosPrescription = PreviosPrescription & "</thead>"
-                        PreviosPrescription = PreviosPrescription & "<tbody>"
+                        PreviousDiagnosisTable = "<table style='table-layout: fixed; padding-top:5px;width:100%;font-size:15px !important;' border='0' id='tblDentPrevDiagnosis' class='TableDataHover CommonTable dataTable'>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<thead>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<tr class='TableHead'>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th style='' align='center' style='width:10%;'>Tooth #.</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th style='' align='center' style='width:10%;'>Surface</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th style='' align='left' style='width:10%;'>ICD</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th align='left'  style='width:40%;'>Diagnosis Name</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th align='left' style='width: 10%'>Level</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<th align='left' style='width:10%;'>Type</th>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "</thead>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "<tbody>"
                         For interval = 0 To dtbindDiagnosis.Rows.Count - 1
-                            PreviosPrescription = PreviosPrescription & "<tr class='TableData' style='border-top: 2px solid rgb(0, 0, 0);'>"
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ToothNo"))) & "</td>"
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("Surface"))) & "</td>"
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ICD_CODE"))) & "</td>"
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ICD_DESC"))) & "</td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<tr class='TableData' style='border-top: 2px solid rgb(0, 0, 0);'>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ToothNo"))) & "</td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("Surface"))) & "</td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ICD_CODE"))) & "</td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & Server.HtmlEncode(Convert.ToString(dtbindDiagnosis.Rows(interval)("ICD_DESC"))) & "</td>"
                             ' A level of "1" shows as Principal and any other value as Secondary.
                             ' A null level shows blank.
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_LEVEL")), If(dtbindDiagnosis.Rows(interval)("ICD_LEVEL") = "1", "Principal", "Secondary"), "") & " </td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_LEVEL")), If(dtbindDiagnosis.Rows(interval)("ICD_LEVEL") = "1", "Principal", "Secondary"), "") & " </td>"
                             ' A type of "1" shows as Provisional and any other value as Final. A
                             ' null type shows blank.
-                            PreviosPrescription = PreviosPrescription & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_TYPE")), If(dtbindDiagnosis.Rows(interval)("ICD_TYPE") = "1", "Provisional", "Final"), "") & "</td>"
-                            PreviosPrescription = PreviosPrescription & "</tr>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "<td style='white-space:pre-wrap; word-wrap:break-word'>" & If(Not IsDBNull(dtbindDiagnosis.Rows(interval)("ICD_TYPE")), If(dtbindDiagnosis.Rows(interval)("ICD_TYPE") = "1", "Provisional", "Final"), "") & "</td>"
+                            PreviousDiagnosisTable = PreviousDiagnosisTable & "</tr>"
                         Next
-                        PreviosPrescription = PreviosPrescription & "</tbody>"
-                        PreviosPrescription = PreviosPrescription & "</table>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "</tbody>"
+                        PreviousDiagnosisTable = PreviousDiagnosisTable & "</table>"
                     End If
-                    ' PreviosPrescription is cleared after each use. It is therefore non-empty
+                    ' PreviousDiagnosisTable is cleared after each use. It is therefore non-empty
                     ' only when this visit produced a table. The block's closing div is added only
                     ' in that case.
-                    If PreviosPrescription <> "" Then
-                        innerDiagnosisHtml = innerDiagnosisHtml & PreviosPrescription
+                    If PreviousDiagnosisTable <> "" Then
+                        innerDiagnosisHtml = innerDiagnosisHtml & PreviousDiagnosisTable
                         innerDiagnosisHtml = innerDiagnosisHtml & "</div>"
                         outerDiagnosisHtml = outerDiagnosisHtml & innerDiagnosisHtml
                         innerDiagnosisHtml = ""
-                        PreviosPrescription = ""
+                        PreviousDiagnosisTable = ""
                     Else
                         innerDiagnosisHtml = ""
                     End If

@@ -101,30 +101,25 @@ Partial Class EMR_DentalOrdering
                 opDto.VisitDate = VisitDate
                 opDto.UserCode = CType(Session("UserCode"), String)
                 opDto.Priority = "L"
-                Dim btchtool As Date
-                btchtool = Nothing
-                Dim dtinvtool As New DataTable
-                Dim invbl_tool As New InvestigationBLL
-                Dim invamttool As String = ""
-                Dim dt_graph As New DataTable
-                Dim Dtgradio As New GraphicalRadiologyBLL
-                Dim grantt As String = ""
+                Dim dtInvestigationSaved As New DataTable
+                Dim objInvestigations As New InvestigationBLL
+                Dim UnbilledInv As String = ""
+                Dim dtRadioInvSaved As New DataTable
+                Dim objclsGraphical As New GraphicalRadiologyBLL
+                Dim UnbilledRadio As String = ""
 
-                dtinvtool = CType(invbl_tool.LoadInvestigations(opDto.OpnKey, InvestigationDto.InvestigationType.Laboratory, Request("DoCode"), ""), DataTable)
-                If dtinvtool.Rows.Count > 0 Then
-                    invamttool = Val(dtinvtool.Compute("sum(Value)", "Scheme='I' and ExcludeCreditLimit='N'") & "")
+                dtInvestigationSaved = objInvestigations.LoadInvestigations(opDto.OpnKey, InvestigationDto.InvestigationType.Laboratory, Request("DoCode"), "")
+                If dtInvestigationSaved.Rows.Count > 0 Then
+                    UnbilledInv = Val(dtInvestigationSaved.Compute("sum(Value)", "Scheme='I' and ExcludeCreditLimit='N'") & "")
                 End If
 
-                If Not objGeneralFunction.ConvertToDate(Request("VisitDate"), btchtool, "dd/MM/yyyy") Then
-                    Throw New Exception("Invalid Visit Date")
-                End If
-                dt_graph = Dtgradio.GetSavedData(Request("Pt_no"), Request("VisitNo"), Request("DoCode"), btchtool)
-                If dt_graph.Rows.Count > 0 Then
-                    grantt = Val(dt_graph.Compute("sum(Amt)", "Scheme='I' and ExcludeCreditLimit='N'") & "")
+                dtRadioInvSaved = objclsGraphical.GetSavedData(Request("Pt_no"), Request("VisitNo"), Request("DoCode"), VisitDate)
+                If dtRadioInvSaved.Rows.Count > 0 Then
+                    UnbilledRadio = Val(dtRadioInvSaved.Compute("sum(Amt)", "Scheme='I' and ExcludeCreditLimit='N'") & "")
                 End If
 
                 Dim totalproc_amt_schm As New Double
-                totalproc_amt_schm = Val(txtTotalSchemeAmount.Value.Replace(",", "")) + Val(grantt) + Val(invamttool)
+                totalproc_amt_schm = Val(txtTotalSchemeAmount.Value.Replace(",", "")) + Val(UnbilledRadio) + Val(UnbilledInv)
 
 
                 For rptItemCount As Integer = 0 To rptDentOrder.Items.Count - 1
@@ -149,74 +144,74 @@ Partial Class EMR_DentalOrdering
                             Return False
                         End If
 
-                        Dim CredtImt = New DentalGraphicalDto()
-                        CredtImt.pod_date = PodDate
-                        CredtImt.pt_no = Request("pt_no")
-                        CredtImt.vsc_slno = Request("VisitNo")
-                        CredtImt.do_code = Request("DoCode")
-                        CredtImt.lb_CODE = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptlbCode"), HtmlInputHidden).Value
-                        CredtImt.po_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPoSlno"), HtmlInputHidden).Value
-                        CredtImt.pr_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPrSlno"), HtmlInputHidden).Value
-                        CredtImt.inc_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptIncSlno"), HtmlInputHidden).Value
-                        CredtImt.poc_pdcode = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPdCode"), HtmlInputHidden).Value
+                        Dim objListDto = New DentalGraphicalDto()
+                        objListDto.pod_date = PodDate
+                        objListDto.pt_no = Request("pt_no")
+                        objListDto.vsc_slno = Request("VisitNo")
+                        objListDto.do_code = Request("DoCode")
+                        objListDto.lb_CODE = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptlbCode"), HtmlInputHidden).Value
+                        objListDto.po_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPoSlno"), HtmlInputHidden).Value
+                        objListDto.pr_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPrSlno"), HtmlInputHidden).Value
+                        objListDto.inc_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptIncSlno"), HtmlInputHidden).Value
+                        objListDto.poc_pdcode = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptPdCode"), HtmlInputHidden).Value
 
                         If CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptToothSlNo"), HtmlInputHidden).Value = "" Then
-                            CredtImt.pd_slno = 0
+                            objListDto.pd_slno = 0
                         Else
-                            CredtImt.pd_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptToothSlNo"), HtmlInputHidden).Value
+                            objListDto.pd_slno = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptToothSlNo"), HtmlInputHidden).Value
                         End If
 
-                        CredtImt.pd_code = CType(rptDentOrder.Items(rptItemCount).FindControl("hidProcPdCode"), HtmlInputHidden).Value
+                        objListDto.pd_code = CType(rptDentOrder.Items(rptItemCount).FindControl("hidProcPdCode"), HtmlInputHidden).Value
 
-                        CredtImt.pon_qty = CType(rptDentOrder.Items(rptItemCount).FindControl("txtQty"), HtmlInputText).Value
+                        objListDto.pon_qty = CType(rptDentOrder.Items(rptItemCount).FindControl("txtQty"), HtmlInputText).Value
 
 
-                        CredtImt.poc_Remarks = CType(rptDentOrder.Items(rptItemCount).FindControl("txtRemarks"), HtmlTextArea).Value.Replace("'", "''")
+                        objListDto.poc_Remarks = CType(rptDentOrder.Items(rptItemCount).FindControl("txtRemarks"), HtmlTextArea).Value.Replace("'", "''")
 
                         If CDbl(lblMaxCreditLimit.Text) < totalproc_amt_schm And Val(lblMaxCreditLimit.Text) > 0 And CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptScheme"), HtmlInputHidden).Value = "I" Then
-                            CredtImt.Approvalrequired = "Y"
+                            objListDto.Approvalrequired = "Y"
                         Else
                             Dim bo As String = ""
                             Dim objBLLInvestigation As New InvestigationBLL()
-                            bo = objBLLInvestigation.GetProcedureApprReqd(CredtImt.pd_code, hdnInSchemeCheck.Value)
+                            bo = objBLLInvestigation.GetProcedureApprReqd(objListDto.pd_code, hdnInSchemeCheck.Value)
                             If bo = "Y" Then
-                                CredtImt.Approvalrequired = "Y"
+                                objListDto.Approvalrequired = "Y"
                             Else
-                                CredtImt.Approvalrequired = "N"
+                                objListDto.Approvalrequired = "N"
                             End If
 
                         End If
 
                         If CType(rptDentOrder.Items(rptItemCount).FindControl("hdnApprReqRequest"), HtmlInputHidden).Value = "Y" Then
-                            CredtImt.AppReqrequest = "Y"
-                            CredtImt.Approvalrequired = "Y"
+                            objListDto.AppReqrequest = "Y"
+                            objListDto.Approvalrequired = "Y"
 
                         ElseIf CType(rptDentOrder.Items(rptItemCount).FindControl("hdnApprReqRequest"), HtmlInputHidden).Value = "C" Then
-                            CredtImt.AppReqrequest = "C"
-                            CredtImt.Approvalrequired = "N"
+                            objListDto.AppReqrequest = "C"
+                            objListDto.Approvalrequired = "N"
                         Else
                             If CDbl(lblMaxCreditLimit.Text) < totalproc_amt_schm And Val(lblMaxCreditLimit.Text) > 0 And CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptScheme"), HtmlInputHidden).Value = "I" Then
                                 If Request("OrderFrom") = "INS" Then
-                                    CredtImt.AppReqrequest = "C"
-                                    CredtImt.Approvalrequired = "N"
+                                    objListDto.AppReqrequest = "C"
+                                    objListDto.Approvalrequired = "N"
                                 End If
 
 
                             Else
-                                CredtImt.AppReqrequest = "N"
+                                objListDto.AppReqrequest = "N"
                                 If Request("OrderFrom") = "INS" Then
-                                    CredtImt.Approvalrequired = "N"
+                                    objListDto.Approvalrequired = "N"
                                 End If
                             End If
                         End If
 
-                        CredtImt.ApprovalStatus = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptApprovalStatus"), HtmlInputHidden).Value
-                        CredtImt.ToothNo = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptToothNo"), HtmlInputHidden).Value
-                        CredtImt.Surfaces = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptSurface"), HtmlInputHidden).Value
-                        CredtImt.Coords = CType(rptDentOrder.Items(rptItemCount).FindControl("hidrptCoords"), HtmlInputHidden).Value & "x,x,"
-                        CredtImt.Rate = Val(CType(rptDentOrder.Items(rptItemCount).FindControl("txtQty"), HtmlInputText).Value) * Val(CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptRate"), HtmlInputHidden).Value)
-                        CredtImt.PdnOrder = rptItemCount
-                        ListGraphicalDto.Add(CredtImt)
+                        objListDto.ApprovalStatus = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptApprovalStatus"), HtmlInputHidden).Value
+                        objListDto.ToothNo = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptToothNo"), HtmlInputHidden).Value
+                        objListDto.Surfaces = CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptSurface"), HtmlInputHidden).Value
+                        objListDto.Coords = CType(rptDentOrder.Items(rptItemCount).FindControl("hidrptCoords"), HtmlInputHidden).Value & "x,x,"
+                        objListDto.Rate = Val(CType(rptDentOrder.Items(rptItemCount).FindControl("txtQty"), HtmlInputText).Value) * Val(CType(rptDentOrder.Items(rptItemCount).FindControl("hidRptRate"), HtmlInputHidden).Value)
+                        objListDto.PdnOrder = rptItemCount
+                        ListGraphicalDto.Add(objListDto)
                     End If
 
                 Next

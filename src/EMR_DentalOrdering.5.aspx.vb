@@ -15,7 +15,7 @@ Partial Class EMR_DentalOrdering
     Protected Sub grdItemSelection_RowCommand(ByVal sender As Object, ByVal e As System.Web.UI.WebControls.GridViewCommandEventArgs) Handles grdItemSelection.RowCommand
         Dim dtTempb, dtTemp As New DataTable
         Dim dr, dr1 As DataRow
-        Dim objucis As New GenFunction
+        Dim objGenFunction As New GenFunction
         Dim bflag As String = "0"
         Dim i As Integer = 0
 
@@ -73,7 +73,7 @@ Partial Class EMR_DentalOrdering
                         dr("Qty") = CType(rptDentOrder.Items(I).FindControl("txtQty"), System.Web.UI.HtmlControls.HtmlInputText).Value
                         dr("Remarks") = CType(rptDentOrder.Items(I).FindControl("txtRemarks"), System.Web.UI.HtmlControls.HtmlTextArea).Value
                         Dim dtFirstDate As Date
-                        If objucis.ConvertToDate(CType(rptDentOrder.Items(I).FindControl("hidRptDate"), System.Web.UI.HtmlControls.HtmlInputHidden).Value, dtFirstDate, "dd/MM/yyyy") = False Then
+                        If objGenFunction.ConvertToDate(CType(rptDentOrder.Items(I).FindControl("hidRptDate"), System.Web.UI.HtmlControls.HtmlInputHidden).Value, dtFirstDate, "dd/MM/yyyy") = False Then
                             Throw New Exception("Invalid Date")
                         End If
                         dr("Date") = dtFirstDate
