@@ -1,702 +1,603 @@
-Imports System.Globalization
 Imports System.Web.UI
 Imports System.Web.UI.HtmlControls
 Imports System.Web.UI.WebControls
 
 Namespace ASP
+
     Partial Public Class emr_dentalordering_aspx
         Inherits Global.EMR_DentalOrdering
 
         ''' <summary>
-        ''' DebuggerNonUserCode makes the debugger step over these builder methods. This counter is
-        ''' a hidden field, so its value goes back to the server with each postback.
+        ''' Shared across every request for this page type. FrameworkInitialize points each
+        ''' instance at it. Nothing fills it (the constructor reads no resource), so it stays
+        ''' Nothing and, under Mono, the resource-based literals add no markup.
         ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhdnPrevTrtPlanLoadCounter() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            ' The page field is set before the ID and attributes, so the field refers to this
-            ' instance from the start.
-            hdnPrevTrtPlanLoadCounter = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hdnPrevTrtPlanLoadCounter"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhdnPrevOrderLoadCounter() As HtmlInputHidden
-            ' Same pattern as the treatment-plan counter. It sits inside UpdatePanel3, so it is
-            ' refreshed by the same partial postback.
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hdnPrevOrderLoadCounter = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hdnPrevOrderLoadCounter"
-            Return ctrl
-        End Function
+        Private Shared __stringResource As Object
 
         ''' <summary>
-        ''' Content of UpdatePanel3. The three load counters sit inside the panel so their values
-        ''' are rendered again after each partial postback from btnLoadPreviousData. If they sat
-        ''' outside it, a partial postback would leave their client values unchanged.
+        ''' Shared by all instances. It is handed to AddWrappedFileDependencies so the page is
+        ''' rebuilt when a listed file changes. The constructor lists no files, so it stays Nothing.
         ''' </summary>
+        Private Shared __fileDependencies As Object
+
         <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control94(ByVal __ctrl As Control)
-            Dim previousEntriesDiv As HtmlGenericControl
-            Dim loadPreviousButton As HtmlInputButton
-            Dim examCounter As HtmlInputHidden
-            Dim treatmentCounter As HtmlInputHidden
-            Dim orderCounter As HtmlInputHidden
+        Public Sub New()
+            Me.AppRelativeVirtualPath = "~/EMR/DentalOrdering.aspx"
+        End Sub
+
+        ''' <summary>
+        ''' Every @Page directive says AutoEventWireup="false": handlers are wired by Handles only,
+        ''' never also by their Page_* names.
+        ''' </summary>
+        Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlButton4() As HtmlInputButton
+            Dim button4Ctrl As HtmlInputButton = New HtmlInputButton()
+            ' The page field is set before any attribute, so page code and skins reach the same
+            ' instance that is added to the tree.
+            Me.Button4 = button4Ctrl
+            button4Ctrl.TemplateControl = Me
+            ' A plain button never submits the form by itself. A click does nothing server-side
+            ' unless script handles it.
+            CType(button4Ctrl, IAttributeAccessor).SetAttribute("type", "button")
+            button4Ctrl.ID = "Button4"
+            button4Ctrl.Value = "Show Fav List"
+            CType(button4Ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
+            ' display:none still renders the element, so client script can find and show it.
+            ' Visible=False would leave it out of the HTML entirely.
+            CType(button4Ctrl, IAttributeAccessor).SetAttribute("style", "display: none;")
+            Return button4Ctrl
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Sub __BuildControl__control97(ByVal __ctrl As Control)
+            Dim diagRadTypeDiv As HtmlGenericControl
+            Dim surfaceHidden, coordsHidden, pdCodeHidden, toothSlNoHidden, countHidden As HtmlInputHidden
+            Dim button4Ctrl As HtmlInputButton
+            Dim codLabel As HtmlGenericControl
+            Dim dentTypeList As DropDownList
+            Dim dentTypeHidden As HtmlInputHidden
+            Dim favButton, markButton As HtmlInputButton
+            Dim favHidden As HtmlInputHidden
+            Dim itemRepeater As Repeater
+            Dim toothNoHidden As HtmlInputHidden
+            ' Children render in the order they are added. The literal chunks carry raw markup
+            ' between the controls, so reordering any call here shifts or breaks the HTML around
+            ' the controls.
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           "))
-            previousEntriesDiv = __BuildControldivPreviousExamEntries()
-            parser.AddParsedSubObject(previousEntriesDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+            diagRadTypeDiv = Me.__BuildControldivDiagRadType()
+            parser.AddParsedSubObject(diagRadTypeDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            <div id=""DaigmainRight"" style=""margin-top: 2px; margin-left: 5px; width: 46%; float: right;" & vbCrLf & "                                height: 32px; text-align: right; margin-right: 18px;"">" & vbCrLf & "                                "))
+            codLabel = Me.__BuildControlLabel1()
+            parser.AddParsedSubObject(codLabel)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
+            dentTypeList = Me.__BuildControlopnDiagDentType()
+            parser.AddParsedSubObject(dentTypeList)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
+            dentTypeHidden = Me.__BuildControlhidopnDiagDentType()
+            parser.AddParsedSubObject(dentTypeHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           " & vbCrLf & "                                 "))
+            favButton = Me.__BuildControlbtnDiagFav()
+            parser.AddParsedSubObject(favButton)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
+            markButton = Me.__BuildControlbtnDaigMark()
+            parser.AddParsedSubObject(markButton)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            " & vbCrLf & "                                "))
+            favHidden = Me.__BuildControlhidDiagFav()
+            parser.AddParsedSubObject(favHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            </div>" & vbCrLf & "                            <div id=""DaigmainContent"">" & vbCrLf & "                                <div id=""DaigGridContainer"">" & vbCrLf & "                                      "))
+            itemRepeater = Me.__BuildControlrptItemSelection()
+            parser.AddParsedSubObject(itemRepeater)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </div>" & vbCrLf & "                            </div>" & vbCrLf & "                            "))
+            toothNoHidden = Me.__BuildControlhidDiagToothNo()
+            parser.AddParsedSubObject(toothNoHidden)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                               "))
-            loadPreviousButton = __BuildControlbtnLoadPreviousData()
-            parser.AddParsedSubObject(loadPreviousButton)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-            examCounter = __BuildControlhdnPrevExmLoadCounter()
-            parser.AddParsedSubObject(examCounter)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-            treatmentCounter = __BuildControlhdnPrevTrtPlanLoadCounter()
-            parser.AddParsedSubObject(treatmentCounter)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                "))
-            orderCounter = __BuildControlhdnPrevOrderLoadCounter()
-            parser.AddParsedSubObject(orderCounter)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           "))
+            surfaceHidden = Me.__BuildControlhidDiagSurface()
+            parser.AddParsedSubObject(surfaceHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                              "))
+            coordsHidden = Me.__BuildControlhidDiagCoords()
+            parser.AddParsedSubObject(coordsHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                               "))
+            pdCodeHidden = Me.__BuildControlhidDiagPdCode()
+            parser.AddParsedSubObject(pdCodeHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+            toothSlNoHidden = Me.__BuildControlhidDiagToothSlNo()
+            parser.AddParsedSubObject(toothSlNoHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+            countHidden = Me.__BuildControlhidDiagCount()
+            parser.AddParsedSubObject(countHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
+            button4Ctrl = Me.__BuildControlButton4()
+            parser.AddParsedSubObject(button4Ctrl)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
         End Sub
 
         <DebuggerNonUserCode()>
-        Private Function __BuildControl__control96() As AsyncPostBackTrigger
-            Dim ctrl As AsyncPostBackTrigger = New AsyncPostBackTrigger()
-            ' The panel finds this button by its ID when it sets up its triggers. If the button is
-            ' renamed, this string must change too, or the trigger cannot find its control.
-            ctrl.ControlID = "btnLoadPreviousData"
-            ' ServerClick is the server event of HtmlInputButton. With this trigger, a click makes
-            ' a partial postback that refreshes UpdatePanel3 instead of the whole page.
-            ctrl.EventName = "ServerClick"
-            Return ctrl
+        Private Function __BuildControlUpdatePanel6() As UpdatePanel
+            Dim panel As UpdatePanel = New UpdatePanel()
+            Me.UpdatePanel6 = panel
+            ' The template method runs only when the panel instantiates its content. Fields such
+            ' as Button4 stay Nothing until then.
+            panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control97))
+            panel.ID = "UpdatePanel6"
+            ' Conditional mode refreshes this panel only for its own triggers, postbacks from its
+            ' child controls, or an explicit Update() call. A postback from another panel leaves
+            ' its contents unchanged on the client.
+            panel.UpdateMode = UpdatePanelUpdateMode.Conditional
+            Return panel
         End Function
 
         <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control95(ByVal __ctrl As UpdatePanelTriggerCollection)
-            ' The trigger must be in the collection before the panel registers its triggers, which
-            ' is why it is added while the panel is built.
-            Dim trigger As AsyncPostBackTrigger = __BuildControl__control96()
+        Private Function __BuildControlbtnDiagDentType() As Button
+            Dim dentTypeButton As Button = New Button()
+            Me.btnDiagDentType = dentTypeButton
+            ' The skin is applied before the explicit properties below, so CssClass and Style set
+            ' here override any skin values.
+            dentTypeButton.ApplyStyleSheetSkin(Me)
+            dentTypeButton.ID = "btnDiagDentType"
+            dentTypeButton.CssClass = "NewButton"
+            ' The button is rendered but hidden, so it can be clicked from script while staying
+            ' off screen.
+            CType(dentTypeButton, IAttributeAccessor).SetAttribute("Style", "margin-right: 40px;" & vbCrLf & "                        display: none;")
+            Return dentTypeButton
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlimgDiagnosis() As HtmlImage
+            Dim diagnosisImage As HtmlImage = New HtmlImage()
+            Me.imgDiagnosis = diagnosisImage
+            CType(diagnosisImage, IAttributeAccessor).SetAttribute("class", "ImgEditor")
+            ' The CSS string contains a line break taken from the markup. Browsers treat it as
+            ' whitespace inside the style value.
+            CType(diagnosisImage, IAttributeAccessor).SetAttribute("style", "width: 100%; height: 100%; background-color: white;" & vbCrLf & "                            z-index: 24;")
+            diagnosisImage.ID = "imgDiagnosis"
+            CType(diagnosisImage, IAttributeAccessor).SetAttribute("data-url", "")
+            CType(diagnosisImage, IAttributeAccessor).SetAttribute("data-tool", "DentPen")
+            CType(diagnosisImage, IAttributeAccessor).SetAttribute("usemap", "#DentalMap")
+            Return diagnosisImage
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControltxtDiagCoords() As HtmlInputHidden
+            Dim coordsHidden As HtmlInputHidden = New HtmlInputHidden()
+            Me.txtDiagCoords = coordsHidden
+            CType(coordsHidden, IAttributeAccessor).SetAttribute("type", "hidden")
+            coordsHidden.ID = "txtDiagCoords"
+            ' Starts empty on every fresh render. A postback brings back whatever client script
+            ' wrote into it.
+            coordsHidden.Value = ""
+            Return coordsHidden
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhidImgDiagnosis() As HtmlInputHidden
+            Dim imageHidden As HtmlInputHidden = New HtmlInputHidden()
+            Me.hidImgDiagnosis = imageHidden
+            CType(imageHidden, IAttributeAccessor).SetAttribute("type", "hidden")
+            imageHidden.ID = "hidImgDiagnosis"
+            imageHidden.Value = ""
+            Return imageHidden
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControldivDiagnosisSummary() As HtmlGenericControl
+            Dim summaryDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divDiagnosisSummary = summaryDiv
+            summaryDiv.ID = "divDiagnosisSummary"
+            CType(summaryDiv, IAttributeAccessor).SetAttribute("style", "padding: 10px;")
+            ' Not rendered at all while False, so script finds no element until server code sets
+            ' it True during an UpdatePanel7 refresh.
+            summaryDiv.Visible = False
+            Dim parser As IParserAccessor = summaryDiv
+            parser.AddParsedSubObject(New LiteralControl("                                       " & vbCrLf & "                                   "))
+            Return summaryDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhdnPreviousDiagCounter() As HtmlInputHidden
+            Dim counterHidden As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnPreviousDiagCounter = counterHidden
+            CType(counterHidden, IAttributeAccessor).SetAttribute("type", "hidden")
+            counterHidden.ID = "hdnPreviousDiagCounter"
+            Return counterHidden
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControldivPreviousDentalDiagnosis() As HtmlGenericControl
+            Dim previousDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.divPreviousDentalDiagnosis = previousDiv
+            previousDiv.TemplateControl = Me
+            previousDiv.ID = "divPreviousDentalDiagnosis"
+            CType(previousDiv, IAttributeAccessor).SetAttribute("class", "TSDashBoard  LGBorder LGShadow")
+            previousDiv.Visible = True
+            CType(previousDiv, IAttributeAccessor).SetAttribute("style", "width: 100%; margin-bottom: 5%; margin-top:10%;")
+            Dim summaryDiv As HtmlGenericControl
+            Dim counterHidden As HtmlInputHidden
+            Dim parser As IParserAccessor = previousDiv
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(176461, 414, True))
+            summaryDiv = Me.__BuildControldivDiagnosisSummary()
+            parser.AddParsedSubObject(summaryDiv)
+            parser.AddParsedSubObject(New LiteralControl("  " & vbCrLf & "                               </div>" & vbCrLf & "                               "))
+            counterHidden = Me.__BuildControlhdnPreviousDiagCounter()
+            parser.AddParsedSubObject(counterHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           "))
+            Return previousDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Sub __BuildControl__control132(ByVal __ctrl As Control)
+            Dim previousDiv As HtmlGenericControl
+            Dim parser As IParserAccessor = __ctrl
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           "))
+            previousDiv = Me.__BuildControldivPreviousDentalDiagnosis()
+            parser.AddParsedSubObject(previousDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
+        End Sub
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControl__control134() As AsyncPostBackTrigger
+            Dim trigger As AsyncPostBackTrigger = New AsyncPostBackTrigger()
+            ' A ServerClick on the control with this ID refreshes UpdatePanel7 asynchronously,
+            ' even though that control is not inside the panel. The ID must match the control's ID
+            ' exactly.
+            trigger.ControlID = "btnLoadPreviousData"
+            trigger.EventName = "ServerClick"
+            Return trigger
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Sub __BuildControl__control133(ByVal __ctrl As UpdatePanelTriggerCollection)
+            Dim trigger As AsyncPostBackTrigger = Me.__BuildControl__control134()
             __ctrl.Add(trigger)
         End Sub
 
         <DebuggerNonUserCode()>
-        Private Function __BuildControlUpdatePanel3() As UpdatePanel
-            Dim ctrl As UpdatePanel = New UpdatePanel()
-            UpdatePanel3 = ctrl
-            ' The panel builds this template itself later, so the controls inside are not created
-            ' at this point.
-            ctrl.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control94))
-            ctrl.ID = "UpdatePanel3"
-            ' In Conditional mode the panel refreshes only for its own triggers, postbacks from
-            ' its own children, or an explicit Update call. It does not refresh on every partial
-            ' postback of the page.
-            ctrl.UpdateMode = UpdatePanelUpdateMode.Conditional
-            __BuildControl__control95(ctrl.Triggers)
-            Return ctrl
+        Private Function __BuildControlUpdatePanel7() As UpdatePanel
+            Dim panel As UpdatePanel = New UpdatePanel()
+            Me.UpdatePanel7 = panel
+            panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control132))
+            panel.ID = "UpdatePanel7"
+            panel.UpdateMode = UpdatePanelUpdateMode.Conditional
+            Me.__BuildControl__control133(panel.Triggers)
+            Return panel
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControltab_5_contents() As HtmlGenericControl
+            Dim tabDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.tab_5_contents = tabDiv
+            tabDiv.ID = "tab_5_contents"
+            CType(tabDiv, IAttributeAccessor).SetAttribute("class", "tab_contents")
+            ' Client tab code pairs tabs with content by data-menuid and data-content. Changing
+            ' this value changes which tab header this content is tied to.
+            CType(tabDiv, IAttributeAccessor).SetAttribute("data-menuid", "Order")
+            CType(tabDiv, IAttributeAccessor).SetAttribute("style", "overflow-y: scroll; overflow-x: hidden;")
+            Dim diagPanel As UpdatePanel
+            Dim dentTypeButton As Button
+            Dim diagnosisImage As HtmlImage
+            Dim coordsHidden, imageHidden As HtmlInputHidden
+            Dim previousPanel As UpdatePanel
+            Dim parser As IParserAccessor = tabDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
+            diagPanel = Me.__BuildControlUpdatePanel6()
+            parser.AddParsedSubObject(diagPanel)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
+            dentTypeButton = Me.__BuildControlbtnDiagDentType()
+            parser.AddParsedSubObject(dentTypeButton)
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(176875, 367, True))
+            diagnosisImage = Me.__BuildControlimgDiagnosis()
+            parser.AddParsedSubObject(diagnosisImage)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        <map name=""DentalMap"">" & vbCrLf & "                        </map>" & vbCrLf & "                        " & vbCrLf & "                        "))
+            coordsHidden = Me.__BuildControltxtDiagCoords()
+            parser.AddParsedSubObject(coordsHidden)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                         "))
+            imageHidden = Me.__BuildControlhidImgDiagnosis()
+            parser.AddParsedSubObject(imageHidden)
+            ' UpdatePanel7 is added after DiagnosisImage is closed, so the earlier-diagnosis block
+            ' renders below the image, not inside it.
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                   " & vbCrLf & "            "))
+            previousPanel = Me.__BuildControlUpdatePanel7()
+            parser.AddParsedSubObject(previousPanel)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                  " & vbCrLf & "                "))
+            Return tabDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlhdnDecimalVal() As HtmlInputHidden
+            Dim decimalHidden As HtmlInputHidden = New HtmlInputHidden()
+            Me.hdnDecimalVal = decimalHidden
+            CType(decimalHidden, IAttributeAccessor).SetAttribute("type", "hidden")
+            decimalHidden.ID = "hdnDecimalVal"
+            Return decimalHidden
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlcapMaxcreditLimit() As HtmlGenericControl
+            Dim captionLabel As HtmlGenericControl = New HtmlGenericControl("label")
+            Me.capMaxcreditLimit = captionLabel
+            captionLabel.ID = "capMaxcreditLimit"
+            Dim parser As IParserAccessor = captionLabel
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    Maximum Credit Limit :"))
+            Return captionLabel
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControllblMaxCreditLimit() As Label
+            Dim limitLabel As Label = New Label()
+            Me.lblMaxCreditLimit = limitLabel
+            limitLabel.ApplyStyleSheetSkin(Me)
+            limitLabel.ID = "lblMaxCreditLimit"
+            CType(limitLabel, IAttributeAccessor).SetAttribute("Style", "font-weight: bold")
+            Dim parser As IParserAccessor = limitLabel
+            ' Shown until server code sets Text, so the limit reads 0.00 whenever the page never
+            ' assigns it.
+            parser.AddParsedSubObject(New LiteralControl("0.00"))
+            Return limitLabel
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlbtnDummySave() As Button
+            Dim saveButton As Button = New Button()
+            Me.btnDummySave = saveButton
+            saveButton.ApplyStyleSheetSkin(Me)
+            saveButton.ID = "btnDummySave"
+            saveButton.CssClass = "NewButton"
+            saveButton.Text = "Save [Alt+S]"
+            CType(saveButton, IAttributeAccessor).SetAttribute("Style", "margin-right: 40px")
+            ' Renders as an input of type button that posts back through script rather than a
+            ' native submit. Pressing Enter in a field does not fire this button.
+            saveButton.UseSubmitBehavior = False
+            Return saveButton
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlCptAlertmsg() As HtmlGenericControl
+            Dim alertParagraph As HtmlGenericControl = New HtmlGenericControl("p")
+            Me.CptAlertmsg = alertParagraph
+            alertParagraph.ID = "CptAlertmsg"
+            CType(alertParagraph, IAttributeAccessor).SetAttribute("style", "text-align: left;")
+            Dim parser As IParserAccessor = alertParagraph
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        "))
+            Return alertParagraph
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControl__control2() As HtmlHead
+            Dim pageHead As HtmlHead = New HtmlHead("head")
+            Dim parser As IParserAccessor = pageHead
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    <link href=""../../css/styles.css?version=2"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../css/dentalordering.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""css/Emr.css?v=5.9"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../Content/styles.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""../../App_Themes/Omega/css/calendar.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & vbCrLf & "    " & vbCrLf & "    <link href=""library/owlcarousel/owl.carousel.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""https://cdnjs.cloudflare.com/ajax/libs/jqueryui/1.12.1/themes/base/jquery-ui.min.css""" & vbCrLf & "        rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""library/JCrop/css/jquery.Jcrop.min.css"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <link href=""css/DentalLabelImage.css?v=1.188"" rel=""stylesheet"" type=""text/css"" />" & vbCrLf & "    <script type=""text/javascript"" src=""js/toothdetail.js?version=1""></script>" & vbCrLf))
+            Return pageHead
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlScriptManager1() As ScriptManager
+            Dim scriptManagerCtrl As ScriptManager = New ScriptManager()
+            Me.ScriptManager1 = scriptManagerCtrl
+            scriptManagerCtrl.ID = "ScriptManager1"
+            scriptManagerCtrl.EnablePageMethods = True
+            scriptManagerCtrl.ScriptMode = ScriptMode.Release
+            scriptManagerCtrl.EnablePartialRendering = True
+            Return scriptManagerCtrl
         End Function
 
         ''' <summary>
-        ''' Builds the exam findings section. Children render in the order they are added, each
-        ''' control placed between markup literals, so reordering these calls moves the fields on
-        ''' the page.
+        ''' ProgressTemplate of updateProgress1: a static overlay with the loading image.
         ''' </summary>
         <DebuggerNonUserCode()>
-        Private Function __BuildControlExamEntryContent() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
-            ExamEntryContent = ctrl
-            ctrl.ID = "ExamEntryContent"
-            Dim symmetriesBox As HtmlInputCheckBox
-            Dim architectureText, lipsText, cheeksText, tongueText, pharynxText, fomText, intraOralOtherText As HtmlTextArea
-            Dim bleedingBox, supressionBox, pocketingBox, swellingBox As HtmlInputCheckBox
-            Dim upperBuccalDiv, lowerBuccalDiv, upperPalatalDiv, upperLingualDiv As HtmlGenericControl
-            Dim prevDataPanel As UpdatePanel
-            Dim painBox As HtmlInputCheckBox
-            Dim lymOtherText As HtmlInputText
-            Dim gstText, colorText, marginsText, papillaeText, consistencyText As HtmlTextArea
-            Dim parser As IParserAccessor = ctrl
-            ' The static markup between the fields is read from the page's resource block rather
-            ' than held in inline strings.
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(162674, 797, True))
-            symmetriesBox = __BuildControlchkSymmmetries()
-            parser.AddParsedSubObject(symmetriesBox)
-            ' The for target must keep the same spelling as the chkSymmmetries ID, three m's
-            ' included, or clicking the label no longer toggles the box.
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                <label for=""chkSymmmetries"">" & vbCrLf & "                                                    A Symmmetries</label><br />" & vbCrLf & "                                                "))
-            swellingBox = __BuildControlchkSwelling()
-            parser.AddParsedSubObject(swellingBox)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                                <label for=""chkSwelling"">" & vbCrLf & "                                                    Swelling</label><br />" & vbCrLf & "                                                "))
-            painBox = __BuildControlchkPain()
-            parser.AddParsedSubObject(painBox)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(163471, 547, True))
-            lymOtherText = __BuildControltxtLymOth()
-            parser.AddParsedSubObject(lymOtherText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(164018, 1306, True))
-            gstText = __BuildControltxtGST()
-            parser.AddParsedSubObject(gstText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(165324, 400, True))
-            colorText = __BuildControltxtExmColor()
-            parser.AddParsedSubObject(colorText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(165724, 402, True))
-            marginsText = __BuildControltxtMargins()
-            parser.AddParsedSubObject(marginsText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(166126, 403, True))
-            papillaeText = __BuildControltxtPapillae()
-            parser.AddParsedSubObject(papillaeText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(166529, 406, True))
-            consistencyText = __BuildControltxtConsistency()
-            parser.AddParsedSubObject(consistencyText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(166935, 407, True))
-            architectureText = __BuildControltxtArchitecture()
-            parser.AddParsedSubObject(architectureText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(167342, 1238, True))
-            lipsText = __BuildControltxtLips()
-            parser.AddParsedSubObject(lipsText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(168580, 401, True))
-            cheeksText = __BuildControltxtCheeks()
-            parser.AddParsedSubObject(cheeksText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(168981, 401, True))
-            tongueText = __BuildControltxtTongue()
-            parser.AddParsedSubObject(tongueText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(169382, 402, True))
-            pharynxText = __BuildControltxtPharynx()
-            parser.AddParsedSubObject(pharynxText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(169784, 398, True))
-            fomText = __BuildControltxtFOM()
-            parser.AddParsedSubObject(fomText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(170182, 401, True))
-            intraOralOtherText = __BuildControltxtIntraOralOth()
-            parser.AddParsedSubObject(intraOralOtherText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(170583, 921, True))
-            bleedingBox = __BuildControlchkBleeding()
-            parser.AddParsedSubObject(bleedingBox)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(171504, 296, True))
-            supressionBox = __BuildControlchkSupression()
-            parser.AddParsedSubObject(supressionBox)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(171800, 300, True))
-            pocketingBox = __BuildControlchkPocketing()
-            parser.AddParsedSubObject(pocketingBox)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(172100, 482, True))
-            upperBuccalDiv = __BuildControldivUpperBuccalRgtExam()
-            parser.AddParsedSubObject(upperBuccalDiv)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            lowerBuccalDiv = __BuildControldivLowerBuccalRgtExam()
-            parser.AddParsedSubObject(lowerBuccalDiv)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            upperPalatalDiv = __BuildControldivUpperpalatalRgtExam()
-            parser.AddParsedSubObject(upperPalatalDiv)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            upperLingualDiv = __BuildControldivUpperLingualRgtExam()
-            parser.AddParsedSubObject(upperLingualDiv)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                             " & vbCrLf & "                           "))
-            ' The previous-data panel is added last, after the four region divs, so it renders at
-            ' the end of the exam section.
-            prevDataPanel = __BuildControlUpdatePanel3()
-            parser.AddParsedSubObject(prevDataPanel)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                           " & vbCrLf & "                        "))
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControltab_3_contents() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
-            tab_3_contents = ctrl
-            ctrl.ID = "tab_3_contents"
-            ' This is the only tab built here with the tab_contents_active class. Overflow-y
-            ' scroll keeps the long exam form inside the tab.
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "tab_contents  tab_contents_active")
-            CType(ctrl, IAttributeAccessor).SetAttribute("data-menuid", "ExmEntry")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "overflow-y: scroll; overflow-x: hidden;")
-            Dim examinationText As HtmlTextArea
-            Dim hospitalList As DropDownList
-            Dim previousExamText As HtmlTextArea
-            Dim examEntryDiv As HtmlGenericControl
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(172582, 327, True))
-            examinationText = __BuildControltxtExamination()
-            parser.AddParsedSubObject(examinationText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(172909, 897, True))
-            hospitalList = __BuildControlddlReferenceHospital()
-            parser.AddParsedSubObject(hospitalList)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(173806, 442, True))
-            previousExamText = __BuildControltxtPreviousExamination()
-            parser.AddParsedSubObject(previousExamText)
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(174248, 310, True))
-            examEntryDiv = __BuildControlExamEntryContent()
-            parser.AddParsedSubObject(examEntryDiv)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    </div>" & vbCrLf & "                "))
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' The Perio tab holds only a heading and does not carry tab_contents_active.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControltab_4_contents() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
-            tab_4_contents = ctrl
-            ctrl.ID = "tab_4_contents"
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "tab_contents")
-            CType(ctrl, IAttributeAccessor).SetAttribute("data-menuid", "Perio")
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    <div class=""TabPage"">" & vbCrLf & "                        Perio Chart" & vbCrLf & "                    </div>" & vbCrLf & "                "))
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Starts with whitespace only. Height 1px and float left keep it from taking vertical
-        ''' space until content is put in.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControldivDiagRadType() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
-            divDiagRadType = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ID = "divDiagRadType"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 0px; margin-left: 5px; width: 46%;" & vbCrLf & "                                float: left; height: 1px;")
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlLabel1() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
-            Label1 = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ID = "Label1"
-            ' This must match the ID of opnDiagDentType, which keeps its rendered id because of
-            ' ClientIDMode.Static.
-            CType(ctrl, IAttributeAccessor).SetAttribute("for", "opnDiagDentType")
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    Patient Type"))
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlopnDiagDentType() As DropDownList
-            Dim ctrl As DropDownList = New DropDownList()
-            opnDiagDentType = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ApplyStyleSheetSkin(Me)
-            ctrl.ID = "opnDiagDentType"
-            ' Static keeps the rendered id exactly "opnDiagDentType". Label1's for attribute
-            ' depends on that, and a naming-container prefix would break the link.
-            ctrl.ClientIDMode = ClientIDMode.Static
-            CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 100px;" & vbCrLf & "                                    height: 29px;")
-            ' Every change of patient type posts the page back to the server.
-            ctrl.AutoPostBack = True
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidopnDiagDentType() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidopnDiagDentType = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidopnDiagDentType"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlbtnDiagFav() As HtmlInputButton
-            ' The type is button, so a click does not submit the form by itself.
-            Dim ctrl As HtmlInputButton = New HtmlInputButton()
-            btnDiagFav = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
-            ctrl.ID = "btnDiagFav"
-            ctrl.Value = "Show Fav List"
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlbtnDaigMark() As HtmlInputButton
-            Dim ctrl As HtmlInputButton = New HtmlInputButton()
-            btnDaigMark = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
-            ctrl.ID = "btnDaigMark"
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
-            ctrl.Value = "Draw"
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' The value starts empty each time the control is built.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidDiagFav() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidDiagFav = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidDiagFav"
-            ctrl.Value = ""
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControldivRadType() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
-            divRadType = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ID = "divRadType"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-top: 0px; margin-left: 5px; width: 46%;" & vbCrLf & "                                float: left; height: 1px;")
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControllblopnDentType() As HtmlGenericControl
-            Dim ctrl As HtmlGenericControl = New HtmlGenericControl("label")
-            lblopnDentType = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ID = "lblopnDentType"
-            CType(ctrl, IAttributeAccessor).SetAttribute("for", "opnDentType")
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    Patient Type"))
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlopnDentType() As DropDownList
-            Dim ctrl As DropDownList = New DropDownList()
-            opnDentType = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ApplyStyleSheetSkin(Me)
-            ctrl.ID = "opnDentType"
-            ctrl.ClientIDMode = ClientIDMode.Static
-            CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 100px;" & vbCrLf & "                                    height: 29px;")
-            ctrl.AutoPostBack = True
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlchkSchemeOnly() As CheckBox
-            Dim ctrl As CheckBox = New CheckBox()
-            chkSchemeOnly = ctrl
-            ctrl.TemplateControl = Me
-            ctrl.ApplyStyleSheetSkin(Me)
-            ctrl.ID = "chkSchemeOnly"
-            ctrl.AutoPostBack = True
-            CType(ctrl, IAttributeAccessor).SetAttribute("Style", "display: none")
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlbtFav() As HtmlInputButton
-            Dim ctrl As HtmlInputButton = New HtmlInputButton()
-            btFav = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
-            ctrl.ID = "btFav"
-            ctrl.Value = "Show Fav List"
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Starts as "N" (all items, not favourites); LoadItems and btFav read it.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidFav() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidFav = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidFav"
-            ctrl.Value = "N"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidActiveMenu() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidActiveMenu = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidActiveMenu"
-            ctrl.Value = "ExmEntry"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidopnDentType() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidopnDentType = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidopnDentType"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlbtnMark() As HtmlInputButton
-            Dim ctrl As HtmlInputButton = New HtmlInputButton()
-            btnMark = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
-            ctrl.ID = "btnMark"
-            ctrl.Value = "Draw"
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;")
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlbtnChkCreditLimit() As HtmlInputButton
-            Dim ctrl As HtmlInputButton = New HtmlInputButton()
-            btnChkCreditLimit = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "button")
-            ctrl.ID = "btnChkCreditLimit"
-            ctrl.Value = ""
-            CType(ctrl, IAttributeAccessor).SetAttribute("class", "NewButton")
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 20px;" & vbCrLf & "                                    display: none;")
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControlhidGISlno() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            hidGISlno = ctrl
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "hidGISlno"
-            ctrl.Value = ""
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' This template holds static markup only, with no server controls.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Sub __BuildControl__control98(ByVal __ctrl As Control)
+        Private Sub __BuildControl__control8(ByVal __ctrl As Control)
             Dim parser As IParserAccessor = __ctrl
-            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(174558, 1324, True))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            <div style=""position: fixed; z-index: 999; height: 100%; width: 100%; background: rgba( 255, 255, 255, 0.5 );" & vbCrLf & "                margin: 0 auto; text-align: center;"">" & vbCrLf & "                <span style=""height: 200%; vertical-align: middle; text-align: center; color: #6f6666;"">" & vbCrLf & "                    <br />" & vbCrLf & "                    <img src=""../../App_Themes/Omega/images/Loading.gif"" style=""vertical-align: middle;" & vbCrLf & "                        text-align: center;"" />" & vbCrLf & "                </span>" & vbCrLf & "            </div>" & vbCrLf & "        "))
         End Sub
 
         <DebuggerNonUserCode()>
-        Private Function __BuildControl__control100() As DataBoundLiteralControl
-            ' Five fixed strings and four bound strings alternate when rendered: fixed 0, bound 0,
-            ' fixed 1, bound 1, up to bound 3, then fixed 4 last. Adding a column means raising
-            ' both counts and adding the fixed string that goes with it.
-            Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(5, 4)
-            ctrl.TemplateControl = Me
-            ctrl.SetStaticString(0, vbCrLf & "                                        <tr class=""TableData"">" & vbCrLf & "                                            <td nowrap align=""center"">" & vbCrLf & "                                               ")
-            ctrl.SetStaticString(1, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td nowrap>" & vbCrLf & "                                                ")
-            ctrl.SetStaticString(2, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td >" & vbCrLf & "                                              " & vbCrLf & "                                                ")
-            ctrl.SetStaticString(3, vbCrLf & "                                            </td>" & vbCrLf & "                                             <td >" & vbCrLf & "                                              " & vbCrLf & "                                                ")
-            ctrl.SetStaticString(4, vbCrLf & "                                            </td>" & vbCrLf & "                                            <td nowrap>" & vbCrLf & "                                                " & vbCrLf & "                                                ")
-            AddHandler ctrl.DataBinding, AddressOf __DataBind__control100
-            Return ctrl
+        Private Function __BuildControlupdateProgress1() As UpdateProgress
+            Dim progressCtrl As UpdateProgress = New UpdateProgress()
+            Me.updateProgress1 = progressCtrl
+            progressCtrl.ProgressTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control8))
+            progressCtrl.ID = "updateProgress1"
+            Return progressCtrl
         End Function
 
         ''' <summary>
-        ''' Fills the four bound slots of one diagnosis row in this order: tooth number, surface,
-        ''' ICD code, ICD description. The slot numbers must stay in step with the fixed strings set
-        ''' in __BuildControl__control100.
+        ''' Tab header. Each header's data-content names the tab body whose data-menuid is the
+        ''' header's ID (ExmEntry tab_3, Exam tab_2, Order tab_1, Perio tab_4, Diagnosis tab_5).
         ''' </summary>
-        Public Sub __DataBind__control100(ByVal sender As Object, ByVal e As EventArgs)
-            Dim item As RepeaterItem
-            Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            ' The cast only succeeds while the literal sits inside a Repeater item template.
-            ' Binding it anywhere else throws InvalidCastException.
-            item = CType(literal.BindingContainer, RepeaterItem)
-            ' Convert.ToString turns Nothing and DBNull into an empty string, so a missing value
-            ' gives an empty cell. A data item that lacks the named column throws instead.
-            literal.SetDataBoundString(0, Convert.ToString(item.DataItem("ToothNo"), CultureInfo.CurrentCulture))
-            literal.SetDataBoundString(1, Convert.ToString(item.DataItem("Surface"), CultureInfo.CurrentCulture))
-            literal.SetDataBoundString(2, Convert.ToString(item.DataItem("ICD_CODE"), CultureInfo.CurrentCulture))
-            literal.SetDataBoundString(3, Convert.ToString(item.DataItem("ICD_DESC"), CultureInfo.CurrentCulture))
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlExmEntry() As HtmlGenericControl
+            Dim exmEntryDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.ExmEntry = exmEntryDiv
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("class", "exam opened linked")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-content", "tab_3_contents")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            exmEntryDiv.ID = "ExmEntry"
+            CType(exmEntryDiv, IAttributeAccessor).SetAttribute("style", "display: none")
+            Dim parser As IParserAccessor = exmEntryDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Exam" & vbCrLf & "                    "))
+            Return exmEntryDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlExam() As HtmlGenericControl
+            Dim examDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Exam = examDiv
+            CType(examDiv, IAttributeAccessor).SetAttribute("class", "exam linked")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-content", "tab_2_contents")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(examDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            examDiv.ID = "Exam"
+            Dim parser As IParserAccessor = examDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Dental Exam" & vbCrLf & "                    "))
+            Return examDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlOrder() As HtmlGenericControl
+            Dim orderDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Order = orderDiv
+            CType(orderDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-content", "tab_1_contents")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(orderDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            orderDiv.ID = "Order"
+            Dim parser As IParserAccessor = orderDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Dental Order" & vbCrLf & "                    "))
+            Return orderDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlPerio() As HtmlGenericControl
+            Dim perioDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Perio = perioDiv
+            CType(perioDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-content", "tab_4_contents")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(perioDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            perioDiv.ID = "Perio"
+            Dim parser As IParserAccessor = perioDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Perio Chart" & vbCrLf & "                    "))
+            Return perioDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlDiagnosis() As HtmlGenericControl
+            Dim diagnosisDiv As HtmlGenericControl = New HtmlGenericControl("div")
+            Me.Diagnosis = diagnosisDiv
+            diagnosisDiv.ID = "Diagnosis"
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("class", "exam closed linked")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-content", "tab_5_contents")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-toggle", "tab")
+            CType(diagnosisDiv, IAttributeAccessor).SetAttribute("data-target", "exam")
+            Dim parser As IParserAccessor = diagnosisDiv
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        Diagnosis" & vbCrLf & "                    "))
+            Return diagnosisDiv
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Function __BuildControlform1() As HtmlForm
+            Dim pageForm As HtmlForm = New HtmlForm()
+            Me.form1 = pageForm
+            pageForm.ID = "form1"
+            Dim scriptManagerCtrl As ScriptManager
+            Dim tab3Div, tab4Div, tab5Div As HtmlGenericControl
+            Dim decimalHidden As HtmlInputHidden
+            Dim captionLabel As HtmlGenericControl
+            Dim limitLabel As Label
+            Dim saveButton As Button
+            Dim alertParagraph As HtmlGenericControl
+            Dim progressCtrl As UpdateProgress
+            Dim exmEntryDiv, examDiv, orderDiv, perioDiv, diagnosisDiv, tab1Div, tab2Div As HtmlGenericControl
+            Dim parser As IParserAccessor = pageForm
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
+            scriptManagerCtrl = Me.__BuildControlScriptManager1()
+            parser.AddParsedSubObject(scriptManagerCtrl)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    "))
+            progressCtrl = Me.__BuildControlupdateProgress1()
+            parser.AddParsedSubObject(progressCtrl)
+            ' The static markup for the tab header area comes from the page's string resource. It
+            ' depends on the pointer set in FrameworkInitialize.
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(177242, 779, True))
+            exmEntryDiv = Me.__BuildControlExmEntry()
+            parser.AddParsedSubObject(exmEntryDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
+            examDiv = Me.__BuildControlExam()
+            parser.AddParsedSubObject(examDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
+            orderDiv = Me.__BuildControlOrder()
+            parser.AddParsedSubObject(orderDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
+            perioDiv = Me.__BuildControlPerio()
+            parser.AddParsedSubObject(perioDiv)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                     "))
+            diagnosisDiv = Me.__BuildControlDiagnosis()
+            parser.AddParsedSubObject(diagnosisDiv)
+            ' Closes the tab list and its container, then opens tab_contents_container for the
+            ' five tab bodies added below.
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                </ul>" & vbCrLf & "            </div>" & vbCrLf & "            <div class=""tab_contents_container"">" & vbCrLf & "                "))
+            tab1Div = Me.__BuildControltab_1_contents()
+            parser.AddParsedSubObject(tab1Div)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
+            tab2Div = Me.__BuildControltab_2_contents()
+            parser.AddParsedSubObject(tab2Div)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
+            tab3Div = Me.__BuildControltab_3_contents()
+            parser.AddParsedSubObject(tab3Div)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
+            tab4Div = Me.__BuildControltab_4_contents()
+            parser.AddParsedSubObject(tab4Div)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                "))
+            tab5Div = Me.__BuildControltab_5_contents()
+            parser.AddParsedSubObject(tab5Div)
+            ' Closes the tab bodies and the patient content wrappers opened earlier in the static
+            ' markup, then writes the empty divDentMenu div.
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            </div>" & vbCrLf & "        </div>" & vbCrLf & "        </div>" & vbCrLf & "        <div id=""divDentMenu"">" & vbCrLf & "        </div>" & vbCrLf & "        " & vbCrLf & "        " & vbCrLf & "        "))
+            decimalHidden = Me.__BuildControlhdnDecimalVal()
+            parser.AddParsedSubObject(decimalHidden)
+            ' Resource-based literals read slices of the shared string resource. The pointer must
+            ' be set before this method runs, or these chunks cannot be read.
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(178021, 6203, True))
+            captionLabel = Me.__BuildControlcapMaxcreditLimit()
+            parser.AddParsedSubObject(captionLabel)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
+            limitLabel = Me.__BuildControllblMaxCreditLimit()
+            parser.AddParsedSubObject(limitLabel)
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(184224, 306, True))
+            saveButton = Me.__BuildControlbtnDummySave()
+            parser.AddParsedSubObject(saveButton)
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(184530, 386, True))
+            alertParagraph = Me.__BuildControlCptAlertmsg()
+            parser.AddParsedSubObject(alertParagraph)
+            parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(184916, 538, True))
+            Return pageForm
+        End Function
+
+        <DebuggerNonUserCode()>
+        Private Sub __BuildControlTree(ByVal __ctrl As emr_dentalordering_aspx)
+            ' Culture is set before any control is created, so controls built below see the
+            ' request culture from the start.
+            Me.InitializeCulture()
+            Dim pageHead As HtmlHead
+            Dim pageForm As HtmlForm
+            Dim parser As IParserAccessor = __ctrl
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "<!DOCTYPE html PUBLIC ""-//W3C//DTD XHTML 1.0 Transitional//EN"" ""http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd"">" & vbCrLf & "<html xmlns=""http://www.w3.org/1999/xhtml"">" & vbCrLf))
+            pageHead = Me.__BuildControl__control2()
+            parser.AddParsedSubObject(pageHead)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "<body>" & vbCrLf & "    "))
+            pageForm = Me.__BuildControlform1()
+            parser.AddParsedSubObject(pageForm)
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf))
         End Sub
 
-        ''' <summary>
-        ''' Principal posts the value 1.
-        ''' </summary>
         <DebuggerNonUserCode()>
-        Private Function __BuildControl__control102() As ListItem
-            Dim ctrl As ListItem = New ListItem()
-            ctrl.Value = "1"
-            ctrl.Text = "Principal"
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Secondary posts the value 2.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control103() As ListItem
-            Dim ctrl As ListItem = New ListItem()
-            ctrl.Value = "2"
-            ctrl.Text = "Secondary"
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Level selector for a diagnosis row. Nothing here selects an option, so the first option,
-        ''' Principal, shows until something else selects one.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control101() As HtmlSelect
-            Dim ctrl As HtmlSelect = New HtmlSelect()
-            ctrl.TemplateControl = Me
-            ctrl.Name = "cmbLevel"
-            ctrl.ID = "cmbLevel"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%")
-            Dim principalItem As ListItem = __BuildControl__control102()
-            Dim secondaryItem As ListItem
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(principalItem)
-            secondaryItem = __BuildControl__control103()
-            parser.AddParsedSubObject(secondaryItem)
-            ' Mono's HtmlSelect drops its options on every DataBind unless they come from a DataSource.
-            ctrl.DataSource = New ListItem() {principalItem, secondaryItem}
-            ctrl.DataTextField = "Text"
-            ctrl.DataValueField = "Value"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control105() As ListItem
-            Dim ctrl As ListItem = New ListItem()
-            ctrl.Value = "1"
-            ctrl.Text = "Provisional"
-            Return ctrl
-        End Function
-
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control106() As ListItem
-            Dim ctrl As ListItem = New ListItem()
-            ctrl.Value = "2"
-            ctrl.Text = "Final"
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Type selector for a diagnosis row. Provisional posts 1 and Final posts 2. With nothing
-        ''' selected here, Provisional shows first.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control104() As HtmlSelect
-            Dim ctrl As HtmlSelect = New HtmlSelect()
-            ctrl.TemplateControl = Me
-            ctrl.Name = "cmbType"
-            ctrl.ID = "cmbType"
-            CType(ctrl, IAttributeAccessor).SetAttribute("style", "width: 100%")
-            Dim provisionalItem As ListItem = __BuildControl__control105()
-            Dim finalItem As ListItem
-            Dim parser As IParserAccessor = ctrl
-            parser.AddParsedSubObject(provisionalItem)
-            finalItem = __BuildControl__control106()
-            parser.AddParsedSubObject(finalItem)
-            ctrl.DataSource = New ListItem() {provisionalItem, finalItem}
-            ctrl.DataTextField = "Text"
-            ctrl.DataValueField = "Value"
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Hidden copy of the row's ICD description, so it is posted with the form next to the
-        ''' visible cells. Each Repeater item is a naming container, so the rendered ids stay
-        ''' distinct even though the server ID txtDiagnosis repeats on every row.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control107() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "txtDiagnosis"
-            AddHandler ctrl.DataBinding, AddressOf __DataBinding__control107
-            Return ctrl
-        End Function
-
-        ''' <summary>
-        ''' Same binding rules as the row literal: it must be inside a Repeater item, and Nothing or
-        ''' DBNull becomes an empty value.
-        ''' </summary>
-        Public Sub __DataBinding__control107(ByVal sender As Object, ByVal e As EventArgs)
-            Dim item As RepeaterItem
-            Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            item = CType(hidden.BindingContainer, RepeaterItem)
-            hidden.Value = Convert.ToString(item.DataItem("ICD_DESC"), CultureInfo.CurrentCulture)
+        Protected Overrides Sub FrameworkInitialize()
+            ' The base runs first so page-level setup is in place before the tree is built.
+            MyBase.FrameworkInitialize()
+            ' Must come before __BuildControlTree, because every CreateResourceBasedLiteralControl
+            ' call reads from this resource.
+            Me.SetStringResourcePointer(emr_dentalordering_aspx.__stringResource, 0)
+            Me.__BuildControlTree(Me)
+            ' Registered after the tree is built. Changes to the listed files cause the page to be
+            ' rebuilt on a later request.
+            Me.AddWrappedFileDependencies(emr_dentalordering_aspx.__fileDependencies)
         End Sub
 
-        ''' <summary>
-        ''' Hidden copy of the row's ICD code, under the same per-item naming as txtDiagnosis.
-        ''' </summary>
         <DebuggerNonUserCode()>
-        Private Function __BuildControl__control108() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "txtICD"
-            AddHandler ctrl.DataBinding, AddressOf __DataBinding__control108
-            Return ctrl
+        Public Overrides Function GetTypeHashCode() As Integer
+            ' This fixed value identifies the page type to view state handling. Changing it makes
+            ' view state posted from pages already rendered fail validation.
+            Return -1699954773
         End Function
 
-        Public Sub __DataBinding__control108(ByVal sender As Object, ByVal e As EventArgs)
-            Dim item As RepeaterItem
-            Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            item = CType(hidden.BindingContainer, RepeaterItem)
-            hidden.Value = Convert.ToString(item.DataItem("ICD_CODE"), CultureInfo.CurrentCulture)
-        End Sub
-
-        ''' <summary>
-        ''' Hidden copy of the row's diagnosis level, under the same per-item naming as
-        ''' txtDiagnosis.
-        ''' </summary>
         <DebuggerNonUserCode()>
-        Private Function __BuildControl__control109() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "txtLevel"
-            AddHandler ctrl.DataBinding, AddressOf __DataBinding__control109
-            Return ctrl
-        End Function
-
-        Public Sub __DataBinding__control109(ByVal sender As Object, ByVal e As EventArgs)
-            Dim item As RepeaterItem
-            Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            item = CType(hidden.BindingContainer, RepeaterItem)
-            ' The stored level is written as text, exactly as the data item gives it.
-            hidden.Value = Convert.ToString(item.DataItem("ICD_LEVEL"), CultureInfo.CurrentCulture)
+        Public Overrides Sub ProcessRequest(ByVal context As System.Web.HttpContext)
+            ' Delegates unchanged to the base page, which runs the full page life cycle.
+            MyBase.ProcessRequest(context)
         End Sub
-
-        ''' <summary>
-        ''' Hidden copy of the row's diagnosis type, under the same per-item naming as txtDiagnosis.
-        ''' </summary>
-        <DebuggerNonUserCode()>
-        Private Function __BuildControl__control110() As HtmlInputHidden
-            Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
-            ctrl.TemplateControl = Me
-            CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
-            ctrl.ID = "txtType"
-            AddHandler ctrl.DataBinding, AddressOf __DataBinding__control110
-            Return ctrl
-        End Function
-
-        Public Sub __DataBinding__control110(ByVal sender As Object, ByVal e As EventArgs)
-            Dim item As RepeaterItem
-            Dim hidden As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            item = CType(hidden.BindingContainer, RepeaterItem)
-            ' The stored type is written as text, exactly as the data item gives it.
-            hidden.Value = Convert.ToString(item.DataItem("ICD_TYPE"), CultureInfo.CurrentCulture)
-        End Sub
-
     End Class
 End Namespace
