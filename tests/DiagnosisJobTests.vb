@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-''' <summary>Opening a visit (J1), the chart type (J9) and the tooth diagnoses (J10), driven as the client does.</summary>
+''' <summary>Opening a visit, the chart type and the tooth diagnoses, driven as the client does.</summary>
 <Collection("page")>
 Public Class DiagnosisJobTests
     Private ReadOnly S As PageServer

@@ -1,8 +1,8 @@
 Imports System.Text
 
 ''' <summary>
-''' The examination tabs through the served page: saving the exam entry (J2) and the treatment chart (J3)
-''' with their drawings, loading the earlier visits' data per tab (J11), and discarding the temporary images (J12).
+''' The examination tabs through the served page: saving the exam entry and the treatment chart
+''' with their drawings, loading the earlier visits' data per tab, and discarding the temporary images.
 ''' </summary>
 <Collection("page")>
 Public Class ExamJobTests
@@ -66,7 +66,7 @@ Public Class ExamJobTests
         Assert.All(values.Where(Function(v) Not v.Key.StartsWith("h")), Sub(v) Assert.Equal(v.Value, reloaded(v.Key)))
     End Sub
 
-    ''' <summary>J2: btSave on the exam-entry tab.</summary>
+    ''' <summary>btSave on the exam-entry tab.</summary>
     <Fact>
     Public Sub SavesTheExamEntryWithItsChartAndDrawings()
         SaveChart("ExmEntry", ChartColumns("Exam", Function(jaw, cell) "PCN_" & jaw & "EXAM_" & cell), "ExamEntryDentalExam",
@@ -79,7 +79,7 @@ Public Class ExamJobTests
                      {entry("PCC_EXAMMINATION"), entry("IO_LIPS"), entry("P_BLEEDING"), entry("P_POCKETING"), entry("RH_CODE")})
     End Sub
 
-    ''' <summary>J3: btSave on the treatment-chart tab; the plan's quote is saved once, not doubled.</summary>
+    ''' <summary>btSave on the treatment-chart tab; the plan's quote is saved once, not doubled.</summary>
     <Fact>
     Public Sub SavesTheTreatmentChartAndPlanWithDrawings()
         SaveChart("Exam", ChartColumns("", Function(jaw, cell) jaw & "_" & cell), "DentalExam",
@@ -91,7 +91,7 @@ Public Class ExamJobTests
         Assert.Equal({"Crown on 36 after the patient's consent", "Scaling"}, {exam("PCC_TREATMENTPLAN"), exam("PCC_PREVTREATMENTPLAN")})
     End Sub
 
-    ''' <summary>J2, J3: a visit date not in dd/MM/yyyy fails the save with its message, not with an error page.</summary>
+    ''' <summary>A visit date not in dd/MM/yyyy fails the save with its message, not with an error page.</summary>
     <Fact>
     Public Sub AnUnreadableVisitDateFailsTheSaveWithItsMessage()
         Dim url As String = S.PageUrl().Replace(PageServer.VisitDate, "3/2/2025")
@@ -100,7 +100,7 @@ Public Class ExamJobTests
         Assert.Contains("ShowError('Error','Failed to Save Examination Chart');", S.PostBack(url, html, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Exam"}}))
     End Sub
 
-    ''' <summary>J11: btnLoadPreviousData per tab; the drawings come from the FTP server when there, else the blank charts.</summary>
+    ''' <summary>btnLoadPreviousData per tab; the drawings come from the FTP server when there, else the blank charts.</summary>
     <Fact>
     Public Sub LoadsTheEarlierVisitsDataForEachTab()
         ' V0001's charts, and on the FTP server only its upper buccal drawings.
@@ -140,7 +140,7 @@ Public Class ExamJobTests
         End Try
     End Sub
 
-    ''' <summary>J12: btDeleteTempImg removes the patient's order and exam drawings only.</summary>
+    ''' <summary>btDeleteTempImg removes the patient's order and exam drawings only.</summary>
     <Fact>
     Public Sub DiscardsThePatientsTemporaryImages()
         Dim temp As String = Path.Combine(S.RunDir, "www", "Documents", "Temp")

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The Order tab's jobs through the served page: finding procedures (J4), adding a line for the picked
-''' tooth (J5), removing a line (J6), saving the order (J7) and the credit-limit check (J8). Each test
+''' The Order tab's jobs through the served page: finding procedures, adding a line for the picked
+''' tooth, removing a line, saving the order and the credit-limit check. Each test
 ''' works on its own procedures and teeth, since the tests share one server and database.
 ''' </summary>
 <Collection("page")>
