@@ -38,9 +38,9 @@ Public Class OrderJobTests
     End Function
 
     ''' <summary>Clicks the grid row's Add button of pdCode with a tooth picked on the chart, as the chart script fills it.</summary>
-    Private Function Add(html As String, pdCode As String, tooth As String, toothSlNo As String) As String
+    Private Function Add(html As String, pdCode As String, tooth As String, toothSlNo As String, Optional query As String = "") As String
         Dim button As String = Text.RegularExpressions.Regex.Match(html, "name=""(grdItemSelection\$\w+\$btnAdd)""[^>]*data-pdcode=""" & pdCode & """").Groups(1).Value
-        Return S.PostBack(S.PageUrl(), html, "", New Dictionary(Of String, String) From {
+        Return S.PostBack(S.PageUrl(query), html, "", New Dictionary(Of String, String) From {
             {"hidActiveMenu", "Order"}, {"hidToothNo", tooth}, {"hidSurface", If(tooth = "", "", "O")}, {"hidToothSlNo", toothSlNo},
             {"hidPdCode", If(tooth = "", "", "T" & tooth.Split(","c)(0))}, {"hidCoords", "10,20,40,70"}, {button & ".x", "4"}, {button & ".y", "4"}})
     End Function
@@ -104,9 +104,7 @@ Public Class OrderJobTests
         For Each dated In {({"11", "30/12/2025"}), ({"12", "05/01/2026"})}
             html = Text.RegularExpressions.Regex.Replace(html, "(name=""" & Text.RegularExpressions.Regex.Escape(Line(html, "DP005", dated(0))("Row")) & "\$hidRptDate""[^>]*value="")[^""]*", "${1}" & dated(1))
         Next
-        Dim button As String = Text.RegularExpressions.Regex.Match(html, "name=""(grdItemSelection\$\w+\$btnAdd)""[^>]*data-pdcode=""DP005""").Groups(1).Value
-        Dim added As String = S.PostBack(S.PageUrl("&FutureEnable=Y"), html, "", New Dictionary(Of String, String) From {
-            {"hidActiveMenu", "Order"}, {"hidToothNo", "11"}, {"hidSurface", "O"}, {"hidToothSlNo", "3"}, {button & ".x", "4"}, {button & ".y", "4"}})
+        Dim added As String = Add(html, "DP005", "11", "3", "&FutureEnable=Y")
         Assert.Equal({"30/12/2025", "05/01/2026", "06/01/2026"}, Lines(added).Where(Function(l) l("hidProcPdCode") = "DP005").Select(Function(l) l("hidRptDate")))
     End Sub
 
