@@ -60,7 +60,7 @@ Partial Class EMR_DentalOrdering
                         rowDiagnosis("ICD_LEVEL") = CType(.Items(i).FindControl("cmbLevel"), HtmlSelect).Value
                         rowDiagnosis("ICD_TYPE") = CType(.Items(i).FindControl("cmbType"), HtmlSelect).Value
                         rowDiagnosis("ICD_VERSION") = CType(.Items(i).FindControl("txtIcdVersion"), HtmlInputHidden).Value
-                        If rowDiagnosis("ICD_LEVEL") = 1 Then
+                        If rowDiagnosis("ICD_LEVEL") = 1 AndAlso CType(.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value <> "Y" Then
                             PDFound = PDFound + 1
                         End If
                         If PDFound > 1 Then
@@ -182,7 +182,7 @@ Partial Class EMR_DentalOrdering
                         rowDiagnosis("ICD_DESC") = CType(.Items(i).FindControl("txtDiagnosis"), HtmlInputHidden).Value
                         rowDiagnosis("ICD_CODE") = CType(.Items(i).FindControl("txtICD"), HtmlInputHidden).Value
                         rowDiagnosis("ICD_LEVEL") = CType(.Items(i).FindControl("txtLevel"), HtmlInputHidden).Value
-                        If rowDiagnosis("ICD_LEVEL") = 1 Then
+                        If rowDiagnosis("ICD_LEVEL") = 1 AndAlso CType(.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value <> "Y" Then
                             PDFound = PDFound + 1
                         End If
                         rowDiagnosis("ICD_TYPE") = CType(.Items(i).FindControl("txtType"), HtmlInputHidden).Value
@@ -196,6 +196,7 @@ Partial Class EMR_DentalOrdering
 
                         If arr(0) = CType(.Items(i).FindControl("txtICD"), HtmlInputHidden).Value And arr(1) = CType(.Items(i).FindControl("hdnToothNo"), HtmlInputHidden).Value And arr(2) = CType(.Items(i).FindControl("hdnSurface"), HtmlInputHidden).Value And arr(3) = CType(.Items(i).FindControl("hdnCoords"), HtmlInputHidden).Value Then
                             rowDiagnosis("IsRemoved") = "Y"
+                            If rowDiagnosis("ICD_LEVEL") = 1 Then PDFound = PDFound - 1
                         Else
                             rowDiagnosis("IsRemoved") = CType(.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value
                         End If
@@ -287,7 +288,7 @@ Partial Class EMR_DentalOrdering
                 diagnosisdto.ToothPdcode = CType(rptItemSelection.Items(i).FindControl("hdnPdCode"), HtmlInputHidden).Value
                 If CType(rptItemSelection.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value = "Y" Then diagnosisdto.Removed = True Else diagnosisdto.Removed = False
 
-                If diagnosisdto.Level = 1 Then
+                If diagnosisdto.Level = 1 AndAlso Not diagnosisdto.Removed Then
                     PDFound = PDFound + 1
                 End If
                 If PDFound > 1 Then
@@ -369,7 +370,7 @@ Partial Class EMR_DentalOrdering
                         For i As Integer = 0 To rptItemSelection.Items.Count - 1
                             Dim Diagnosis As String
                             Diagnosis = CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value
-                            If CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value = "1" Then
+                            If CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value = "1" AndAlso CType(rptItemSelection.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value <> "Y" Then
                                 PDFound = True
                                 Return PDFound
                             End If
@@ -389,7 +390,7 @@ Partial Class EMR_DentalOrdering
             For i As Integer = 0 To rptItemSelection.Items.Count - 1
                 Dim Diagnosis As String
                 Diagnosis = CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value
-                If CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value = "1" Then
+                If CType(rptItemSelection.Items(i).FindControl("cmbLevel"), HtmlSelect).Value = "1" AndAlso CType(rptItemSelection.Items(i).FindControl("hidRemoved"), HtmlInputHidden).Value <> "Y" Then
                     PDFound = True
                     Return PDFound
                 End If

@@ -113,8 +113,18 @@ Public Class DiagnosisJobTests
         Dim removed As String = Click(reloaded, Row(reloaded, "K04.0", "46") & "$imgDelete", New Dictionary(Of String, String) From {{"hidActiveMenu", "Diagnosis"}})
         Assert.Null(Row(removed, "K04.0", "46"))
         Assert.NotNull(Row(removed, "K05.1", "26"))
-        Assert.Contains("ShowSuccess();PageReload()", S.PostBack(url, removed, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Diagnosis"}}))
-        Assert.Equal({"K05.1"}, Stored("'K04.0','K05.1'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString()))
+        Assert.Equal("Principal", PageServer.FormFields(removed)(Row(removed) & "$cmbLevel"))
+        ' The removed Principal no longer counts: another may be added, or a shown row marked Principal and saved, and a doctor who
+        ' must give a Principal cannot save without one.
+        Assert.DoesNotContain("ShowError(", Click(removed, Row(removed) & "$imgAdd", Entry(removed, "K04.7", "Periapical abscess without sinus", "Principal", "Final", "47", "D")))
+        S.Query("UPDATE DoctorSettings SET DIAG_MANDATORY = 'Y'")
+        Try
+            Assert.Contains("ShowError('Warning','Cannot Save Without a Principal Diagnosis Selected')", S.PostBack(url, removed, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Diagnosis"}}))
+            Assert.Contains("ShowSuccess();PageReload()", S.PostBack(url, removed, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Diagnosis"}, {Row(removed, "K05.1", "26") & "$cmbLevel", "1"}}))
+        Finally
+            S.Query("UPDATE DoctorSettings SET DIAG_MANDATORY = 'N'")
+        End Try
+        Assert.Equal({"K05.1 1"}, Stored("'K04.0','K05.1'").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString() & " " & r(1).ToString()))
     End Sub
 
     <Fact>
