@@ -55,7 +55,9 @@ Partial Public Class EMR_DentalOrdering
                     keyFolder = keyFolder + "/"
                 End If
                 FolderName = keyFolder & Request("PT_NO") + "/Dental/" + FolderName + "/"
-                If FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                If Not FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
             If hidLBRImageData.Value <> "" Then
@@ -79,7 +81,9 @@ Partial Public Class EMR_DentalOrdering
                     keyFolder = keyFolder + "/"
                 End If
                 FolderName = keyFolder & Request("PT_NO") + "/Dental/" + FolderName + "/"
-                If FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                If Not FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
@@ -104,7 +108,9 @@ Partial Public Class EMR_DentalOrdering
                     keyFolder = keyFolder + "/"
                 End If
                 FolderName = keyFolder & Request("PT_NO") + "/Dental/" + FolderName + "/"
-                If FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                If Not FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
@@ -129,7 +135,9 @@ Partial Public Class EMR_DentalOrdering
                     keyFolder = keyFolder + "/"
                 End If
                 FolderName = keyFolder & Request("PT_NO") + "/Dental/" + FolderName + "/"
-                If FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                If Not FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 
@@ -210,7 +218,9 @@ Partial Public Class EMR_DentalOrdering
                     keyFolder = keyFolder + "/"
                 End If
                 FolderName = keyFolder & Request("PT_NO") + "/Dental/" + FolderName + "/"
-                If FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                If Not FileUpload(FileName, filePath, FolderName, keyFolder & Request("PT_NO") & "/") Then
+                    RunScript("ShowError('Warning','Image could not be saved.');", False)
+                    Return False
                 End If
             End If
 

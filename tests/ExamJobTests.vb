@@ -100,6 +100,26 @@ Public Class ExamJobTests
         Assert.Contains("ShowError('Error','Failed to Save Examination Chart');", S.PostBack(url, html, "btSave", New Dictionary(Of String, String) From {{"hidActiveMenu", "Exam"}}))
     End Sub
 
+    ''' <summary>A drawing the FTP server refuses is reported on each tab that saves one, not shown as saved.</summary>
+    <Fact>
+    Public Sub ADrawingTheFtpServerRefusesIsReported()
+        Dim html As String = S.Send(S.PageUrl(), Nothing)
+        Dim footer As String = Text.RegularExpressions.Regex.Match(html, "name=""(rptItemSelection\$ctl\d+)\$imgAdd""").Groups(1).Value
+        S.Query("UPDATE HospitalSettings SET FTP_PASSWORD = 'changed'")
+        Try
+            For Each posted In {New Dictionary(Of String, String) From {{"hidActiveMenu", "Exam"}, {"hidUBRImageData", DataUrl("UpperBuccalRgt")}},
+                                New Dictionary(Of String, String) From {{"hidActiveMenu", "ExmEntry"}, {"hidUBRExamImageData", DataUrl("UpperBuccalRgtExam")}},
+                                New Dictionary(Of String, String) From {{"hidActiveMenu", "Diagnosis"}, {"hidImgDiagnosis", DataUrl("Teeth")}, {"hidDiagToothNo", "18"},
+                                    {footer & "$txtICD", "K00.0"}, {footer & "$txtDiagnosis", "Anodontia"}, {footer & "$txtIcdVersion", "ICD10"}}}
+                Dim result As String = S.PostBack(S.PageUrl(), html, "btSave", posted)
+                Assert.Contains("ShowError('Warning','Image could not be saved.');", result)
+                Assert.DoesNotContain("PageReload()", result)
+            Next
+        Finally
+            S.Query("UPDATE HospitalSettings SET FTP_PASSWORD = 'dental'; DELETE FROM DentalDiagnosis WHERE ICD_CODE = 'K00.0'")
+        End Try
+    End Sub
+
     ''' <summary>btnLoadPreviousData per tab; the drawings come from the FTP server when there, else the blank charts.</summary>
     <Fact>
     Public Sub LoadsTheEarlierVisitsDataForEachTab()
