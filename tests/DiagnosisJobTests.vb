@@ -11,7 +11,7 @@ Public Class DiagnosisJobTests
     End Sub
 
     ''' <summary>The repeater prefix (rptItemSelection$ctlNN) of the footer, or of the shown row with that ICD and tooth (Nothing if none).</summary>
-    Private Shared Function Row(html As String, Optional icd As String = Nothing, Optional tooth As String = Nothing) As String
+    Friend Shared Function Row(html As String, Optional icd As String = Nothing, Optional tooth As String = Nothing) As String
         If icd Is Nothing Then Return Regex.Match(html, "name=""(rptItemSelection\$ctl\d+)\$imgAdd""").Groups(1).Value
         Dim f = PageServer.FormFields(html)
         Return f.Keys.Where(Function(k) k.EndsWith("$hdnToothNo") AndAlso f(k) = tooth).Select(Function(k) k.Substring(0, k.LastIndexOf("$"c))).

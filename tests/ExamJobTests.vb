@@ -104,7 +104,7 @@ Public Class ExamJobTests
     <Fact>
     Public Sub ADrawingTheFtpServerRefusesIsReported()
         Dim html As String = S.Send(S.PageUrl(), Nothing)
-        Dim footer As String = Text.RegularExpressions.Regex.Match(html, "name=""(rptItemSelection\$ctl\d+)\$imgAdd""").Groups(1).Value
+        Dim footer As String = DiagnosisJobTests.Row(html)
         S.Query("UPDATE HospitalSettings SET FTP_PASSWORD = 'changed'")
         Try
             For Each posted In {New Dictionary(Of String, String) From {{"hidActiveMenu", "Exam"}, {"hidUBRImageData", DataUrl("UpperBuccalRgt")}},
